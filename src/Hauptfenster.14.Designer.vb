@@ -1,0 +1,67 @@
+Partial Class Hauptfenster
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents tbNFDVor As System.Windows.Forms.TextBox
+    Friend WithEvents rtbNFDSysVor As System.Windows.Forms.RichTextBox
+    Friend WithEvents gbNFDSubJetzt As System.Windows.Forms.GroupBox
+    Friend WithEvents lbNFDSubJetzt As System.Windows.Forms.Label
+    Friend WithEvents rtbNFDSubJetzt As System.Windows.Forms.RichTextBox
+    Friend WithEvents gbNFDSubVor As System.Windows.Forms.GroupBox
+    Friend WithEvents lbNFDSubVor As System.Windows.Forms.Label
+    Friend WithEvents rtbNFDSubVor As System.Windows.Forms.RichTextBox
+    Friend WithEvents gbNFDSysNach As System.Windows.Forms.GroupBox
+    Friend WithEvents tbNFDNach As System.Windows.Forms.TextBox
+    Friend WithEvents rtbNFDSysNach As System.Windows.Forms.RichTextBox
+    Friend WithEvents gbNFDSysJetzt As System.Windows.Forms.GroupBox
+    Friend WithEvents tbNFDJetzt As System.Windows.Forms.TextBox
+    Friend WithEvents rtbNFDSysJetzt As System.Windows.Forms.RichTextBox
+    Friend WithEvents gbNFDSuperNach As System.Windows.Forms.GroupBox
+    Friend WithEvents lbNFDSuperNach As System.Windows.Forms.Label
+    Friend WithEvents rtbNFDSuperNach As System.Windows.Forms.RichTextBox
+    Friend WithEvents gbNFDSuperJetzt As System.Windows.Forms.GroupBox
+    Friend WithEvents lbNFDSuperJetzt As System.Windows.Forms.Label
+    Friend WithEvents rtbNFDSuperJetzt As System.Windows.Forms.RichTextBox
+    Friend WithEvents gbNFDSuperVor As System.Windows.Forms.GroupBox
+    Friend WithEvents lbNFDSuperVor As System.Windows.Forms.Label
+    Friend WithEvents rtbNFDSuperVor As System.Windows.Forms.RichTextBox
+    Friend WithEvents lbNFD As System.Windows.Forms.Label
+    Friend WithEvents pnl9FDAnz As System.Windows.Forms.Panel
+    Friend WithEvents gbNFDNameAnz As System.Windows.Forms.GroupBox
+    Friend WithEvents tbNFDNameAnz As System.Windows.Forms.TextBox
+    Friend WithEvents gbNFDAnz As System.Windows.Forms.GroupBox
+    Friend WithEvents gbNFDSubNachAnz As System.Windows.Forms.GroupBox
+    Friend WithEvents lbNFDSubNachAnz As System.Windows.Forms.Label
+    Friend WithEvents rtbNFDSubNachAnz As System.Windows.Forms.RichTextBox
+    Friend WithEvents gbNFDSysVorAnz As System.Windows.Forms.GroupBox
+    Friend WithEvents tbNFDVorAnz As System.Windows.Forms.TextBox
+    Friend WithEvents rtbNFDSysVorAnz As System.Windows.Forms.RichTextBox
+    Friend WithEvents gbNFDSubJetztAnz As System.Windows.Forms.GroupBox
+    Friend WithEvents lbNFDSubJetztAnz As System.Windows.Forms.Label
+    Friend WithEvents rtbNFDSubJetztAnz As System.Windows.Forms.RichTextBox
+    Friend WithEvents gbNFDSubVorAnz As System.Windows.Forms.GroupBox
+    Friend WithEvents lbNFDSubVorAnz As System.Windows.Forms.Label
+    Friend WithEvents rtbNFDSubVorAnz As System.Windows.Forms.RichTextBox
+    Friend WithEvents gbNFDSysNachAnz As System.Windows.Forms.GroupBox
+    Friend WithEvents tbNFDNachAnz As System.Windows.Forms.TextBox
+    Friend WithEvents rtbNFDSysNachAnz As System.Windows.Forms.RichTextBox
+    Friend WithEvents gbNFDSysJetztAnz As System.Windows.Forms.GroupBox
+    Friend WithEvents tbNFDJetztAnz As System.Windows.Forms.TextBox
+    Friend WithEvents rtbNFDSysJetztAnz As System.Windows.Forms.RichTextBox
+    Friend WithEvents gbNFDSuperNachAnz As System.Windows.Forms.GroupBox
+    Friend WithEvents lbNFDSuperNachAnz As System.Windows.Forms.Label
+    Friend WithEvents rtbNFDSuperNachAnz As System.Windows.Forms.RichTextBox
+    Friend WithEvents gbNFDSuperJetztAnz As System.Windows.Forms.GroupBox
+    Friend WithEvents lbNFDSuperJetztAnz As System.Windows.Forms.Label
+    Friend WithEvents rtbNFDSuperJetztAnz As System.Windows.Forms.RichTextBox
+    Friend WithEvents gbNFDSuperVorAnz As System.Windows.Forms.GroupBox
+    Friend WithEvents lbNFDSuperVorAnz As System.Windows.Forms.Label
+    Friend WithEvents rtbNFDSuperVorAnz As System.Windows.Forms.RichTextBox
+    Friend WithEvents lbNFDAnz As System.Windows.Forms.Label
+    Friend WithEvents cmdNFDBack As System.Windows.Forms.Button
+    Friend WithEvents cmdNFDAufg As System.Windows.Forms.Button
+    Friend WithEvents cmdNFDChange As System.Windows.Forms.Button
+    Friend WithEvents ReportErstellenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HilfeToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ÜberToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+
+End Class

@@ -1,0 +1,67 @@
+Imports System.Windows.Forms
+Partial Class Hauptfenster
+  Inherits System.Windows.Forms.Form
+
+  Friend WithEvents tabWBfaAnz As System.Windows.Forms.TabPage
+  Friend WithEvents dgvWBKostenAnz As System.Windows.Forms.DataGridView
+  Friend WithEvents DataGridViewTextBoxColumn13 As System.Windows.Forms.DataGridViewTextBoxColumn
+  Friend WithEvents DataGridViewTextBoxColumn14 As System.Windows.Forms.DataGridViewTextBoxColumn
+  Friend WithEvents DataGridViewTextBoxColumn15 As System.Windows.Forms.DataGridViewTextBoxColumn
+  Friend WithEvents DataGridViewTextBoxColumn16 As System.Windows.Forms.DataGridViewTextBoxColumn
+  Friend WithEvents dgvWBMainAnz As System.Windows.Forms.DataGridView
+  Friend WithEvents DataGridViewTextBoxColumn17 As System.Windows.Forms.DataGridViewTextBoxColumn
+  Friend WithEvents DataGridViewTextBoxColumn18 As System.Windows.Forms.DataGridViewTextBoxColumn
+  Friend WithEvents DataGridViewTextBoxColumn19 As System.Windows.Forms.DataGridViewTextBoxColumn
+  Friend WithEvents tabWBKostenAnz As System.Windows.Forms.TabPage
+  Friend WithEvents Label1 As System.Windows.Forms.Label
+  Friend WithEvents Label2 As System.Windows.Forms.Label
+  Friend WithEvents dgvWBKostenNormAnz As System.Windows.Forms.DataGridView
+  Friend WithEvents DataGridViewTextBoxColumn20 As System.Windows.Forms.DataGridViewTextBoxColumn
+  Friend WithEvents DataGridViewTextBoxColumn21 As System.Windows.Forms.DataGridViewTextBoxColumn
+  Friend WithEvents DataGridViewTextBoxColumn22 As System.Windows.Forms.DataGridViewTextBoxColumn
+  Friend WithEvents dgvWBFunkNormAnz As System.Windows.Forms.DataGridView
+  Friend WithEvents DataGridViewTextBoxColumn23 As System.Windows.Forms.DataGridViewTextBoxColumn
+  Friend WithEvents DataGridViewTextBoxColumn24 As System.Windows.Forms.DataGridViewTextBoxColumn
+  Friend WithEvents DataGridViewTextBoxColumn25 As System.Windows.Forms.DataGridViewTextBoxColumn
+  Friend WithEvents tbWBgraphAnz As System.Windows.Forms.TabPage
+  Friend WithEvents plnGraphAnz As System.Windows.Forms.Panel
+  Friend WithEvents gbWBNameAnz As System.Windows.Forms.GroupBox
+  Friend WithEvents tbWBNameAnz As System.Windows.Forms.TextBox
+  Friend WithEvents lbWBAnz As System.Windows.Forms.Label
+  Friend WithEvents DataGridViewTextBoxColumn8 As System.Windows.Forms.DataGridViewTextBoxColumn
+  Friend WithEvents clmRang As System.Windows.Forms.DataGridViewTextBoxColumn
+  Friend WithEvents clmUmrech As System.Windows.Forms.DataGridViewTextBoxColumn
+  Friend WithEvents pnlTRAnz As System.Windows.Forms.Panel
+  Friend WithEvents cmdTRBack As System.Windows.Forms.Button
+  Friend WithEvents cmdTRAufg As System.Windows.Forms.Button
+  Friend WithEvents cmdTRChange As System.Windows.Forms.Button
+  Friend WithEvents gbTRDurchfAnz As System.Windows.Forms.GroupBox
+  Friend WithEvents cmdTRremAnz As System.Windows.Forms.Button
+  Friend WithEvents cmdTRaddAnz As System.Windows.Forms.Button
+  Friend WithEvents lvTRAnz As System.Windows.Forms.ListView
+  Friend WithEvents ColumnHeader4 As System.Windows.Forms.ColumnHeader
+  Friend WithEvents ColumnHeader5 As System.Windows.Forms.ColumnHeader
+  Friend WithEvents ColumnHeader6 As System.Windows.Forms.ColumnHeader
+  Friend WithEvents ColumnHeader7 As System.Windows.Forms.ColumnHeader
+  Friend WithEvents cbTRNeuerFTAnz As System.Windows.Forms.ComboBox
+  Friend WithEvents lbTRNeuFTAnz As System.Windows.Forms.Label
+  Friend WithEvents cbTRruleAnz As System.Windows.Forms.ComboBox
+  Friend WithEvents lbTRRegelAnz As System.Windows.Forms.Label
+  Friend WithEvents cbTRFunkAnz As System.Windows.Forms.ComboBox
+  Friend WithEvents lbTRFunkAnz As System.Windows.Forms.Label
+  Friend WithEvents lbTRKompAnz As System.Windows.Forms.Label
+  Friend WithEvents cbTRKompAnz As System.Windows.Forms.ComboBox
+  Friend WithEvents gbTRFAauswAnz As System.Windows.Forms.GroupBox
+  Friend WithEvents dgvTRFAAnz As System.Windows.Forms.DataGridView
+  Friend WithEvents DataGridViewTextBoxColumn26 As System.Windows.Forms.DataGridViewTextBoxColumn
+  Friend WithEvents cbTRinhAnz As System.Windows.Forms.ComboBox
+  Friend WithEvents gbTRNameAnz As System.Windows.Forms.GroupBox
+  Friend WithEvents tbTRNameAnz As System.Windows.Forms.TextBox
+  Friend WithEvents lbTRAnz As System.Windows.Forms.Label
+  Friend WithEvents ÜberToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+  Friend WithEvents SpeichernUnterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lbProjTitel As System.Windows.Forms.Label
+    Friend WithEvents cmdProjAufg As System.Windows.Forms.Button
+    Friend WithEvents cmdProjIdee As System.Windows.Forms.Button
+    Friend WithEvents gbProjHerausf As System.Windows.Forms.GroupBox
+End Class
