@@ -731,6 +731,7 @@ Partial Class Hauptfenster
         '
         'tvControll
         '
+        Me.tvControll.ContextMenuStrip = Me.cmsBaumBearbeiten
         Me.tvControll.Location = New System.Drawing.Point(5, 31)
         Me.tvControll.Name = "tvControll"
         tkProjekt.Name = "tkProjekt"

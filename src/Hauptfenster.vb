@@ -130,4 +130,99 @@ Partial Public Class Hauptfenster
     ''' aktuell starts as Nothing, like the other String fields.
     ''' </summary>
     Public aktuell As String
+
+    '--- Start ---
+    Private Sub Hauptfenster_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Die Widerspruchsmatrizen liegen im Programmordner.
+        XDoc = XDocument.Load(System.IO.Path.Combine(My.Application.Info.DirectoryPath, "Matrix.xml"))
+        XDoc2003 = XDocument.Load(System.IO.Path.Combine(My.Application.Info.DirectoryPath, "Matrix2003.xml"))
+        links = True
+        Me.Enabled = False
+        start.Show()
+    End Sub
+
+    '--- Baum ---
+    Private Sub tvControll_AfterSelect(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles tvControll.AfterSelect
+        TreeviewClass.Treeview()
+    End Sub
+
+    Private Sub tvControll_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles tvControll.MouseDown
+        ' Ein Rechtsklick wählt den Knoten für das Kontextmenü, ohne seinen Eintrag anzuzeigen.
+        If e.Button = MouseButtons.Right And tvControll.GetNodeAt(e.Location) IsNot Nothing Then
+            links = False
+            tvControll.SelectedNode = tvControll.GetNodeAt(e.Location)
+            links = True
+        End If
+    End Sub
+
+    Private Sub LöschenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LöschenToolStripMenuItem.Click
+        Kontextmenü.löschen()
+    End Sub
+
+    '--- Willkommen ---
+    Private Sub cmdProjNFD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdProjNFD.Click
+        Proj.NFD()
+    End Sub
+
+    Private Sub cmdProjFA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdProjFA.Click
+        Proj.FA()
+    End Sub
+
+    Private Sub cmdProjIV_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdProjIV.Click
+        Proj.IV()
+    End Sub
+
+    Private Sub cmdProjWB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdProjWB.Click
+        Proj.WB()
+    End Sub
+
+    Private Sub cmdProjTR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdProjTR.Click
+        Proj.TR()
+    End Sub
+
+    Private Sub cmdProjFT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdProjFT.Click
+        Proj.FT()
+    End Sub
+
+    Private Sub cmdProjPNFD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdProjPNFD.Click
+        Proj.PNFD()
+    End Sub
+
+    Private Sub cmdProjTW_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdProjTW.Click
+        Proj.TW()
+    End Sub
+
+    Private Sub cmdProjPW_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdProjPW.Click
+        Proj.PW()
+    End Sub
+
+    Private Sub cmdProjSFA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdProjSFA.Click
+        Proj.SFA()
+    End Sub
+
+    Private Sub cmdProjEFDB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdProjEFDB.Click
+        Proj.EDB()
+    End Sub
+
+    Private Sub cmdProjAufg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdProjAufg.Click
+        AufgabeFreiDef.Show()
+    End Sub
+
+    Private Sub cmdProjIdee_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdProjIdee.Click
+        IdeeFreiDef.Show()
+    End Sub
+
+    '--- Namensfelder: Titel tragen das Kürzel ihrer Methode ("NFD: ", "PNFD: ", "FA: ", ...) ---
+    Private Function Kürzel(ByVal Feld As TextBox) As String
+        ' tbNFDName und tbNFDNameAnz geben "NFD: ", tbpNFDName gibt "PNFD: ".
+        Return UCase(Split(Mid(Feld.Name, 3), "Name")(0)) & ": "
+    End Function
+
+    Private Sub Name_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbNFDName.Leave, tbNFDNameAnz.Leave, tbpNFDName.Leave, tbpNFDNameAnz.Leave, tbFAName.Leave, tbFANameAnz.Leave, tbIVName.Leave, tbIVNameAnz.Leave, tbWBName.Leave, tbWBNameAnz.Leave, tbTRName.Leave, tbTRNameAnz.Leave, tbFTName.Leave, tbFTNameAnz.Leave, tbTWName.Leave, tbTWNameAnz.Leave, tbPWName.Leave, tbPWNameAnz.Leave, tbSFAName.Leave, tbSFANameAnz.Leave
+        If sender.Text <> "" And Not sender.Text.StartsWith(Kürzel(sender)) Then sender.Text = Kürzel(sender) & sender.Text
+    End Sub
+
+    Private Sub NameAnz_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbNFDNameAnz.Click, tbpNFDNameAnz.Click, tbFANameAnz.Click, tbIVNameAnz.Click, tbWBNameAnz.Click, tbTRNameAnz.Click, tbFTNameAnz.Click, tbTWNameAnz.Click, tbPWNameAnz.Click, tbSFANameAnz.Click
+        If sender.Text.StartsWith(Kürzel(sender)) Then sender.Text = Mid(sender.Text, Len(Kürzel(sender)) + 1)
+    End Sub
 End Class

@@ -280,7 +280,7 @@ Public Class TreeviewClass
                         ' Rows(Tiefe) is the row after the Tiefe added ones, so it exists only
                         ' when the grid keeps its new-row line. Without that line this throws, and
                         ' the outer Catch skips the function list below.
-                        For i = 0 To Tiefe - 1
+                        For i As Integer = 0 To Tiefe - 1
                             Hauptfenster.dgvFAIntAnz.Rows(Tiefe).Cells(i).Style.BackColor = Color.Gray
                         Next
 

@@ -106,7 +106,7 @@ Public Class WB
         aZahl()
         Dim j As Integer
         Dim a As Integer
-        For Each my As DataGridViewRow In Hauptfenster.dgvWBMain.Rows
+        For Each my As DataGridViewRow In Global.WindowsApplication.My.MyProject.Forms.Hauptfenster.dgvWBMain.Rows
             If my.Cells(1).Value = "B" Or my.Cells(1).Value = "b" Then
                 ' B scores two above the best numbered A, because feld(max, 2) equals max. With A1
                 ' to A3 present, B gets 5. The score is stored as text and converted back when 2
@@ -473,7 +473,7 @@ Public Class WB
         aZahlAnz()
         Dim j As Integer
         Dim a As Integer
-        For Each my As DataGridViewRow In Hauptfenster.dgvWBMainAnz.Rows
+        For Each my As DataGridViewRow In Global.WindowsApplication.My.MyProject.Forms.Hauptfenster.dgvWBMainAnz.Rows
             If my.Cells(1).Value = "B" Or my.Cells(1).Value = "b" Then
                 my.Cells(2).Value = feld(max, 2) + 2
             Else

@@ -1,0 +1,67 @@
+Imports System.Reflection
+Imports System.Threading
+
+''' <summary>
+''' Drives the program's own forms. Visual Basic keeps its default form instances per thread, so
+''' each test runs on a thread of its own and meets a new main window.
+''' </summary>
+Friend Module Fenster
+
+    Public Sub Lauf(ByVal body As Action)
+        Dim fehler As Exception = Nothing
+        Dim t As New Thread(Sub()
+                                Try
+                                    body()
+                                Catch ex As Exception
+                                    fehler = ex
+                                Finally
+                                    For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                        f.Dispose()
+                                    Next
+                                End Try
+                            End Sub)
+        t.IsBackground = True
+        t.SetApartmentState(ApartmentState.STA)
+        t.Start()
+        If Not t.Join(120000) Then Throw New TimeoutException("Test blieb stehen (Dialog offen?)")
+        If fehler IsNot Nothing Then Throw New Exception(fehler.Message, fehler)
+    End Sub
+
+    Public Function H() As Hauptfenster
+        Return Global.WindowsApplication.My.MyProject.Forms.Hauptfenster
+    End Function
+
+    Public ReadOnly Property Forms As Global.WindowsApplication.My.MyProject.MyForms
+        Get
+            Return Global.WindowsApplication.My.MyProject.Forms
+        End Get
+    End Property
+
+    ''' <summary>Raises an event of a control the way the user's action would, through its OnX method.</summary>
+    Public Sub Ereignis(ByVal ziel As Object, ByVal name As String, Optional ByVal args As EventArgs = Nothing)
+        Dim m = ziel.GetType().GetMethods(BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public) _
+                .First(Function(x) x.Name = "On" & name AndAlso x.GetParameters().Length = 1)
+        m.Invoke(ziel, New Object() {If(args, EventArgs.Empty)})
+    End Sub
+
+    ''' <summary>Starts the program's main window and creates a project through the start dialog, in a new folder.</summary>
+    Public Function NeuesProjekt(Optional ByVal name As String = "Testprojekt") As String
+        Dim ordner = Path.Combine(Path.GetTempPath(), "triz-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(ordner)
+        Environment.CurrentDirectory = ordner
+        H().Show()
+        Forms.start.tbProjname.Text = name
+        Forms.start.cmdNew.PerformClick()
+        Return Path.Combine(ordner, name & ".xml")
+    End Function
+
+    ''' <summary>The project file as it is on disk now.</summary>
+    Public Function Datei() As XDocument
+        Return XDocument.Load(H().Pfad)
+    End Function
+
+    ''' <summary>The entry with the given title in the project file.</summary>
+    Public Function Eintrag(ByVal titel As String) As XElement
+        Return Datei().Root.Elements("Eintrag").FirstOrDefault(Function(x) x.Element("Titel").Value = titel)
+    End Function
+End Module
