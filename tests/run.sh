@@ -4,6 +4,8 @@ set -e
 cd "$(dirname "$0")/.."
 dotnet build tests/WindowsApplication.Tests.vbproj -nologo -v q
 runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
+# A home of its own keeps the program's saved settings (Mono's registry) out of the user's.
+export HOME="$(mktemp -d)"
 export MONO_IOMAP=all LANG=de_DE.UTF-8 PATH="$PWD/stubs:$PATH"
 set +e
 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" tests/bin/Debug/net48/WindowsApplication.Tests.dll \
