@@ -159,6 +159,22 @@ Partial Public Class Hauptfenster
         Kontextmenü.löschen()
     End Sub
 
+    '--- Menü ---
+    Private Sub SpeichernUnterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpeichernUnterToolStripMenuItem.Click
+        Dim SaveFileDialog1 As New SaveFileDialog
+        SaveFileDialog1.Filter = "XML-Datein(*.xml)|*.xml"
+        If SaveFileDialog1.ShowDialog() = DialogResult.OK Then XDocDB.Save(SaveFileDialog1.FileName)
+    End Sub
+
+    Private Sub ÜberToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ÜberToolStripMenuItem2.Click, ÜberToolStripMenuItem3.Click
+        About.ShowDialog()
+    End Sub
+
+    Private Sub rtbProjBesch_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rtbProjBesch.Leave
+        XDocDB.<Datenbank>.<Eintrag>.Where(Function(x) x.<ID>.Value = "Proj").<Projekt>.Value = rtbProjBesch.Text
+        XDocDB.Save(Pfad)
+    End Sub
+
     '--- Willkommen ---
     Private Sub cmdProjNFD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdProjNFD.Click
         Proj.NFD()

@@ -64,4 +64,24 @@ Friend Module Fenster
     Public Function Eintrag(ByVal titel As String) As XElement
         Return Datei().Root.Elements("Eintrag").FirstOrDefault(Function(x) x.Element("Titel").Value = titel)
     End Function
+
+    ''' <summary>Answers the next modal dialog the code opens: a timer runs antwort on it once it shows.</summary>
+    Public Sub BeimDialog(ByVal antwort As Action(Of Form))
+        Dim uhr As New System.Windows.Forms.Timer With {.Interval = 200}
+        AddHandler uhr.Tick, Sub()
+                                 Dim dialog = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Visible AndAlso f.Modal)
+                                 If dialog Is Nothing Then Return
+                                 uhr.Stop()
+                                 antwort(dialog)
+                             End Sub
+        uhr.Start()
+    End Sub
+
+    ''' <summary>Answers the next file dialog with this path (Mono's dialog has its file-name box focused).</summary>
+    Public Sub DateiAntwort(ByVal ziel As String)
+        BeimDialog(Sub(dialog)
+                       dialog.ActiveControl.Text = ziel
+                       dialog.AcceptButton.PerformClick()
+                   End Sub)
+    End Sub
 End Module
