@@ -138,7 +138,7 @@ Partial Public Class Hauptfenster
         XDoc2003 = XDocument.Load(System.IO.Path.Combine(My.Application.Info.DirectoryPath, "Matrix2003.xml"))
         links = True
         Me.Enabled = False
-        start.Show()
+        start.ShowDialog()
     End Sub
 
     '--- Baum ---

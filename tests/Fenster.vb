@@ -49,11 +49,22 @@ Friend Module Fenster
         Dim ordner = Path.Combine(Path.GetTempPath(), "triz-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(ordner)
         Environment.CurrentDirectory = ordner
+        BeimDialog(Sub(dialog)
+                       Forms.start.tbProjname.Text = name
+                       Forms.start.cmdNew.PerformClick()
+                   End Sub)
         H().Show()
-        Forms.start.tbProjname.Text = name
-        Forms.start.cmdNew.PerformClick()
         Return Path.Combine(ordner, name & ".xml")
     End Function
+
+    ''' <summary>Starts the program's main window and opens a project file through the start dialog.</summary>
+    Public Sub ProjektÖffnen(ByVal pfad As String)
+        BeimDialog(Sub(dialog)
+                       DateiAntwort(pfad)
+                       Forms.start.cmdload.PerformClick()
+                   End Sub)
+        H().Show()
+    End Sub
 
     ''' <summary>The project file as it is on disk now.</summary>
     Public Function Datei() As XDocument
@@ -65,14 +76,24 @@ Friend Module Fenster
         Return Datei().Root.Elements("Eintrag").FirstOrDefault(Function(x) x.Element("Titel").Value = titel)
     End Function
 
-    ''' <summary>Answers the next modal dialog the code opens: a timer runs antwort on it once it shows.</summary>
-    Public Sub BeimDialog(ByVal antwort As Action(Of Form))
+    ''' <summary>
+    ''' Answers the next modal dialog the code opens: a timer runs antwort on it once it shows, and
+    ''' again while it stays open (a dialog that is still being built may ignore the first answer).
+    ''' </summary>
+    Public Sub BeimDialog(ByVal antwort As Action(Of Form), Optional ByVal erkannt As Func(Of Form, Boolean) = Nothing)
         Dim uhr As New System.Windows.Forms.Timer With {.Interval = 200}
+        Dim beantwortet As Form = Nothing
+        Dim läuft = False
         AddHandler uhr.Tick, Sub()
-                                 Dim dialog = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Visible AndAlso f.Modal)
+                                 If läuft Then Return
+                                 If beantwortet IsNot Nothing AndAlso Not beantwortet.Visible Then uhr.Stop() : Return
+                                 Dim dialog = If(beantwortet, Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Visible AndAlso If(erkannt Is Nothing, f.Modal, erkannt(f))))
                                  If dialog Is Nothing Then Return
-                                 uhr.Stop()
+                                 beantwortet = dialog
+                                 läuft = True
                                  antwort(dialog)
+                                 läuft = False
+                                 If Not dialog.Visible Then uhr.Stop()
                              End Sub
         uhr.Start()
     End Sub
@@ -82,6 +103,6 @@ Friend Module Fenster
         BeimDialog(Sub(dialog)
                        dialog.ActiveControl.Text = ziel
                        dialog.AcceptButton.PerformClick()
-                   End Sub)
+                   End Sub, Function(f) TypeOf f.ActiveControl Is ComboBox)
     End Sub
 End Module

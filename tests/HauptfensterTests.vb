@@ -56,7 +56,7 @@ Public Class HauptfensterTests
     Public Sub ExportSchreibtGleichesDokument()
         Lauf(Sub()
                  MitNFD()
-                 Dim ziel = Path.Combine(Path.GetDirectoryName(H().Pfad), "export.xml")
+                 Dim ziel = Path.Combine(Path.GetDirectoryName(Path.GetFullPath(H().Pfad)), "export.xml")
                  DateiAntwort(ziel)
                  H().SpeichernUnterToolStripMenuItem.PerformClick()
                  Assert.True(XNode.DeepEquals(Datei(), XDocument.Load(ziel)))

@@ -24,10 +24,8 @@ Public Class StartTests
                      "<Eintrag><Titel>Frei</Titel><ID>Aufg</ID><Woher>Frei Definiert</Woher></Eintrag>" &
                      "<Eintrag><Titel>Idee 1</Titel><ID>Idee</ID><Woher>NFD: Tasse</Woher></Eintrag>" &
                      "</Datenbank>")
-                 H().Show()
-                 ' What start.cmdload does once its file dialog has answered.
-                 H().XDocDB = XDocument.Load(pfad)
-                 Funktionen.laden()
+                 ProjektÖffnen(pfad)
+                 Assert.True(H().Enabled)
                  Dim wurzel = H().tvControll.Nodes(0)
                  Assert.Equal("Beschreibung", H().rtbProjBesch.Text)
                  Dim nfd = wurzel.Nodes.Cast(Of TreeNode)().Single(Function(n) n.Text = "NFD: Tasse")
