@@ -583,7 +583,7 @@ Public Class Proj
 
     ''' <summary>
     ''' Resets the pNFD panel to its question templates. The angle-bracket parts are placeholders
-    ''' inside the Text itself. pNFDbool is set True only here.
+    ''' inside the Text itself. pNFDbool is set True here and by the display's Zurück.
     ''' </summary>
     Shared Function PNFD()
 

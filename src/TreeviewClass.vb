@@ -664,7 +664,7 @@ Public Class TreeviewClass
                         Hauptfenster.pnlAufgabeAnz.Visible = False
                         Hauptfenster.pnlIdeeAnz.Visible = False
                         Hauptfenster.pnlSFAIdeeAnz.Visible = False
-                        Hauptfenster.cmdFTBack.Visible = False
+                        Hauptfenster.cmdPNFDBack.Visible = False
                         Hauptfenster.tbpNFDNameAnz.Text = Z...<Titel>.Value
                         Hauptfenster.lbpNFDZugAnz.Text = Z...<ZuAufg>.Value
                         Hauptfenster.tbpNFDAnzTimeSysJetzt.Text = Z...<Jetzt>.Value
