@@ -20,9 +20,9 @@ Public Class NFDTests
                  For i = 0 To 11 : felder(i).Text = "Wert " & Elemente(i) : Next
 
                  h1.cmdPFDSave.PerformClick()
-                 Dim eintrag = Eintrag("NFD: Tasse")
-                 Assert.Equal("NFD", eintrag.Element("ID").Value)
-                 For i = 0 To 11 : Assert.Equal("Wert " & Elemente(i), eintrag.Element(Elemente(i)).Value) : Next
+                 Dim neu = Eintrag("NFD: Tasse")
+                 Assert.Equal("NFD", neu.Element("ID").Value)
+                 For i = 0 To 11 : Assert.Equal("Wert " & Elemente(i), neu.Element(Elemente(i)).Value) : Next
                  Assert.Equal("NFD: Tasse", h1.tvControll.Nodes(0).Nodes.Cast(Of TreeNode)().Last().Text)
                  Assert.True(h1.pnl9FDAnz.Visible And h1.cmdNFDBack.Visible And Not h1.pnl9FD.Visible)
                  Assert.Equal("Wert SysVor", h1.rtbNFDSysVorAnz.Text)
@@ -46,6 +46,9 @@ Public Class NFDTests
                  Assert.True(h1.pnl9FD.Visible And Not h1.pnl9FDAnz.Visible)
                  Assert.True(h1.rtbNFDSysVor.Enabled)
                  Assert.Equal("Wert SysVor", h1.rtbNFDSysVor.Text)
+                 ' Derselbe Knoten im Baum zeigt den Eintrag wieder, ohne Zurück.
+                 h1.tvControll.SelectedNode = h1.tvControll.Nodes(0).Nodes.Cast(Of TreeNode)().Last()
+                 Assert.True(h1.pnl9FDAnz.Visible And Not h1.cmdNFDBack.Visible)
              End Sub)
     End Sub
 
@@ -75,10 +78,10 @@ Public Class NFDTests
                  For i = 0 To 11 : felder(i).Text = "Wert " & Elemente(i) : Next
 
                  h1.cmdpNFDSave.PerformClick()
-                 Dim eintrag = Eintrag("PNFD: Kanne")
-                 Assert.Equal("PNFD", eintrag.Element("ID").Value)
-                 Assert.Equal(aufgabe, eintrag.Element("ZuAufg").Value)
-                 For i = 0 To 11 : Assert.Equal("Wert " & Elemente(i), eintrag.Element(Elemente(i)).Value) : Next
+                 Dim neu = Eintrag("PNFD: Kanne")
+                 Assert.Equal("PNFD", neu.Element("ID").Value)
+                 Assert.Equal(aufgabe, neu.Element("ZuAufg").Value)
+                 For i = 0 To 11 : Assert.Equal("Wert " & Elemente(i), neu.Element(Elemente(i)).Value) : Next
                  Assert.True(h1.pnlpNFDAnz.Visible And h1.cmdPNFDBack.Visible And Not h1.pnlpNFD.Visible)
                  Assert.Equal(aufgabe, h1.lbpNFDZugAnz.Text)
 
@@ -100,6 +103,8 @@ Public Class NFDTests
                  h1.cmdpNFDWahl.PerformClick()
                  Forms.Aufgabenstellung.cmdAuswahl.PerformClick()
                  Assert.Equal(aufgabe, h1.tbpNFDAufName.Text)
+                 h1.tvControll.SelectedNode = h1.tvControll.Nodes(0).Nodes.Cast(Of TreeNode)().Single(Function(n) n.Text = "PNFD: Krug")
+                 Assert.True(h1.pnlpNFDAnz.Visible And Not h1.cmdPNFDBack.Visible)
              End Sub)
     End Sub
 End Class
