@@ -7,6 +7,27 @@ Imports System.Xml.Linq
 
 Public Class IV
 
+    ''' <summary>
+    ''' Lists the functions of the FA titled vonFA in the Funktion column of Tabelle, as WB.combo
+    ''' does: each Item whose carrier is one of the FA's Komp, carrier, action and object joined by
+    ''' spaces.
+    ''' </summary>
+    Public Shared Function combo(ByVal vonFA As String, ByVal Tabelle As DataGridView)
+        Tabelle.Rows.Clear()
+        Dim FA = From MainDoc In Hauptfenster.XDocDB.Descendants("Datenbank").Descendants("Eintrag")
+                 Where MainDoc...<Titel>.Value = vonFA
+                 Select MainDoc
+        Dim SollA As New List(Of String)
+        For Each A In FA.Descendants("Komp")
+            SollA.Add(A.Value)
+        Next
+        For Each B In FA.Descendants("Item")
+            Dim str() As String = Split(B.Value, "!=!")
+            If SollA.Contains(str(0)) = True Then
+                Tabelle.Rows(Tabelle.Rows.Add()).Cells(0).Value = str(0) & " " & str(1) & " " & str(2)
+            End If
+        Next
+    End Function
 
     Public Shared Function Save()
 

@@ -144,8 +144,8 @@ Public Class WB
             End If
         Next
         'Normieren Kosten
-        j = Hauptfenster.dgvWBMain.RowCount - 1 '0 bis j 
-        ' One slot per main row. Names are placed by their cost-grid row index, so each
+        j = Hauptfenster.dgvWBKosten.RowCount - 1 '0 bis j 
+        ' One slot per cost row. Names are placed by their cost-grid row index, so each
         ' component's total lands at the same index.
         Dim Werte(j, 1) As String
         Dim t As Integer = 0
@@ -502,7 +502,7 @@ Public Class WB
             End If
         Next
         'Normieren Kosten
-        j = Hauptfenster.dgvWBMainAnz.RowCount - 1 '0 bis j 
+        j = Hauptfenster.dgvWBKostenAnz.RowCount - 1 '0 bis j 
         Dim Werte(j, 1) As String
         Dim t As Integer = 0
         'Zuordnungsliste etablieren
