@@ -34,9 +34,9 @@ Partial Public Class Hauptfenster
     End Sub
 
     Private Sub tcBWMain_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tcBWMain.SelectedIndexChanged
-        ' Normierung und Grafik: das Diagramm wird direkt gezeichnet, also erst die Seite malen.
+        ' Normierung und Grafik: das Diagramm wird direkt gezeichnet, also erst die gezeigte Seite fertig malen lassen.
         If tcBWMain.SelectedIndex > 0 Then
-            tcBWMain.SelectedTab.Refresh()
+            Application.DoEvents()
             WB.Komp()
         End If
     End Sub
@@ -51,7 +51,7 @@ Partial Public Class Hauptfenster
 
     Private Sub tcBWMainAnz_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tcBWMainAnz.SelectedIndexChanged
         If tcBWMainAnz.SelectedIndex > 0 Then
-            tcBWMainAnz.SelectedTab.Refresh()
+            Application.DoEvents()
             WB.KompAnz()
         End If
     End Sub
