@@ -16,6 +16,7 @@ Public Class EDB
         [Hauptfenster].XDocDB.Save(Hauptfenster.Pfad)
         Dim addit As TreeNode = Hauptfenster.tvControll.Nodes(0).Nodes.Add([Hauptfenster].tbEDBName.Text)
         Hauptfenster.tvControll.SelectedNode = addit
+        [Hauptfenster].cmdEDBBack.Visible = True
         [Hauptfenster].pnlEDB.Visible = False
         [Hauptfenster].pnlEDBAnz.Visible = True
         [Hauptfenster].pnlEDBAnz.Location = New Point(259, 31)
