@@ -167,7 +167,7 @@ Public Class TWClass
 
         ' The display mirrors the two storage branches above.
         If Hauptfenster.lbPrin1.Text = "-" Then
-            Hauptfenster.lbPrin1head.Text = "Alle verwendet"
+            Hauptfenster.lbPrin1Anz.Text = "Alle verwendet"
             Hauptfenster.lbPrin2Anz.Visible = False
             Hauptfenster.lbPrin3Anz.Visible = False
             Hauptfenster.lbPrin4Anz.Visible = False
@@ -299,8 +299,6 @@ Public Class TWClass
         If Hauptfenster.cbABER.Text = Hauptfenster.cbDANN.Text Then
             MsgBox("Physikalischer Widerspruch! Bitte andere Parameter wählen!", , "Fehler")
         End If
-
-        If Hauptfenster.cbABER.Text = Hauptfenster.cbDANN.Text Then MsgBox("Physikalischer Widerspruch! Bitte andere Parameter wählen!", , "Fehler")
 
     End Function
 
