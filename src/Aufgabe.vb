@@ -20,4 +20,19 @@ Public Class Aufgabe
         Hauptfenster.XDocDB.Save(Hauptfenster.Pfad)
 
     End Function
+
+    Public Shared Function IdeeChange()
+        Dim El As String = Hauptfenster.tvControll.SelectedNode.Text
+        Dim n = From B In Hauptfenster.XDocDB.Descendants("Datenbank").Descendants("Eintrag")
+                Where B.Descendants("Titel").Value = El
+                Select B
+        ' pnlIdeeAnz shows an idea with a principle, pnlSFAIdeeAnz one without.
+        If Hauptfenster.pnlIdeeAnz.Visible = True Then
+            n.Elements("Beschreibung").Value = Hauptfenster.rtbIdeeBeschrAnz.Text
+            n.Elements("Gewaehlt").Value = Hauptfenster.tbIdeePrinAnz.Text
+        Else
+            n.Elements("Beschreibung").Value = Hauptfenster.rtbSFAIdeeBeschrAnz.Text
+        End If
+        Hauptfenster.XDocDB.Save(Hauptfenster.Pfad)
+    End Function
 End Class
