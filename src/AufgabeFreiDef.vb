@@ -15,8 +15,8 @@ Public Class AufgabeFreiDef
         xa.Add(xa1)
         Dim xa2 As New XElement("Beschreibung", rtbBeschr.Text)
         xa.Add(xa2)
-        ' The first visible panel in this order sets Woher; if none is visible, the entry gets no
-        ' Woher.
+        ' The first visible panel in this order sets Woher; if none is visible (a task made by Neu
+        ' from a method's input panel), the task counts as freely defined.
         If Hauptfenster.pnlWelcome.Visible = True Then
             Dim xa3 As New XElement("Woher", "Frei Definiert")
             xa.Add(xa3)
@@ -44,6 +44,8 @@ Public Class AufgabeFreiDef
         ElseIf Hauptfenster.pnlFTAnz.Visible = True Then
             Dim xa3 As New XElement("Woher", Hauptfenster.tbFTNameAnz.Text)
             xa.Add(xa3)
+        Else
+            xa.Add(New XElement("Woher", "Frei Definiert"))
         End If
 
         xe.Add(xa)
@@ -71,8 +73,7 @@ Public Class AufgabeFreiDef
             Dim knoten As TreeNode = Hauptfenster.tvControll.SelectedNode
             knoten.Nodes.Add(Name)
         Catch ex As Exception
-            Hauptfenster.tvControll.SelectedNode = Hauptfenster.tvControll.Nodes(0)
-            Dim knoten As TreeNode = Hauptfenster.tvControll.SelectedNode
+            Dim knoten As TreeNode = Hauptfenster.tvControll.Nodes(0)
             knoten.Nodes.Add(Name)
         End Try
         ' The second root node receives a copy in every case.

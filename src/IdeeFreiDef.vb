@@ -22,6 +22,7 @@ Public Class IdeeFreiDef
     el.Add(New XElement("zu", liTitel.SelectedItem))
     eDataBase.Add(el)
     XDocAuf.Save(Hauptfenster.Pfad)
+    Hauptfenster.XDocDB = XDocAuf
     ' The main window's tree must have at least three root nodes; the new title is added under
     ' both the first and the third.
     Hauptfenster.tvControll.Nodes(0).Nodes.Add(buffer)

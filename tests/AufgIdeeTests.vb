@@ -65,7 +65,9 @@ Public Class AufgIdeeTests
                  Forms.Aufgabenstellung.cmdAuswahl.PerformClick()
                  Assert.Equal(titel, H().tbpNFDAufName.Text)
                  ' TW: Neu defines a task whose title lands in the TW field; the TW panel stays.
+                 H().tvControll.SelectedNode = H().tvControll.Nodes(0)
                  H().cmdProjTW.PerformClick()
+                 Assert.True(H().pnlTW.Visible)
                  Forms.Aufgabenstellung.Show()
                  Forms.Aufgabenstellung.cmdNeu.PerformClick()
                  Dim neu = NeueAufgabe("Hebel bricht")
