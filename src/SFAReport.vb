@@ -25,8 +25,8 @@ Public Class SFAReport
             SFAReport.pbSFALsg.Image = My.Resources.Lsg5
         End If
 
-        SFAReport.pbSFAProb.Image.Save(pfad + "\images_" + projektname + "\SFA" & SFA & ".jpg")
-        SFAReport.pbSFALsg.Image.Save(pfad + "\images_" + projektname + "\LsgSFA" & SFA & ".jpg")
+        SFAReport.pbSFAProb.Image.Save(System.IO.Path.Combine(pfad, "images_" + projektname, "SFA" & SFA & ".jpg"))
+        SFAReport.pbSFALsg.Image.Save(System.IO.Path.Combine(pfad, "images_" + projektname, "LsgSFA" & SFA & ".jpg"))
 
     End Function
 

@@ -281,7 +281,7 @@ Public Class WBReport
             End If
         Next
         ' The images_ folder under pfad must exist before saving.
-        wbrepPB.Save(pfad & "\images_" & projektname & "\WB" & wb & ".jpg")
+        wbrepPB.Save(System.IO.Path.Combine(pfad, "images_" & projektname, "WB" & wb & ".jpg"))
     End Function
 
     Public Shared Function maxi()

@@ -15,14 +15,8 @@ Public Class reportfkt
         ' "C:\Users\a\report.html" gives Ordner = "C:\Users\a" and Dateiname = "report.html". The
         ' picture folder is then "C:\Users\a\images_report.html", with the extension kept in the
         ' folder name.
-        Dim Speicherort = Split(SaveFileDialog1.FileName, "\")
-        Dim Ordner As String = Speicherort(0)
-        ' For a file directly in a drive root, such as "C:\r.html", the loop does not run and
-        ' Ordner stays "C:".
-        For OrdnerWachsen = 1 To Speicherort.Length - 2
-            Ordner &= "\" & Speicherort(OrdnerWachsen)
-        Next OrdnerWachsen
-        Dim Dateiname As String = Speicherort(Speicherort.Length - 1)
+        Dim Ordner As String = System.IO.Path.GetDirectoryName(SaveFileDialog1.FileName)
+        Dim Dateiname As String = System.IO.Path.GetFileName(SaveFileDialog1.FileName)
 
         ' t numbers the SFA pictures and WBz numbers the WB pictures. Each is passed to the
         ' painter and used in the matching <img> path, then incremented, so every picture in one
@@ -33,8 +27,8 @@ Public Class reportfkt
         ' The picture folder is created before any painter is called or any <img> is written. The
         ' report links to it with a relative path, so the report and this folder must stay side by
         ' side.
-        If My.Computer.FileSystem.DirectoryExists(Ordner & "\images_" & Dateiname) = False Then
-            My.Computer.FileSystem.CreateDirectory(Ordner & "\images_" & Dateiname)
+        If My.Computer.FileSystem.DirectoryExists(System.IO.Path.Combine(Ordner, "images_" & Dateiname)) = False Then
+            My.Computer.FileSystem.CreateDirectory(System.IO.Path.Combine(Ordner, "images_" & Dateiname))
         End If
 
         ' StreamWriter(path) overwrites an existing file and writes UTF-8, which matches the
