@@ -28,19 +28,9 @@ Public Class ReportTests
                  H().XDocDB = XDocument.Load(pfad)
                  Funktionen.laden()
 
-                 ' Antwort auf den Dateidialog: Name ins (fokussierte) Namensfeld, dann Speichern.
                  Dim ziel = Path.Combine(Path.GetDirectoryName(pfad), "bericht.html")
-                 Dim uhr As New Timer With {.Interval = 200}
-                 AddHandler uhr.Tick, Sub()
-                                          Dim dialog = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Visible AndAlso TypeOf f.ActiveControl Is ComboBox)
-                                          If dialog Is Nothing Then Return
-                                          uhr.Stop()
-                                          dialog.ActiveControl.Text = ziel
-                                          dialog.AcceptButton.PerformClick()
-                                      End Sub
-                 uhr.Start()
+                 DateiAntwort(ziel)
                  H().ReportErstellenToolStripMenuItem1.PerformClick()
-                 uhr.Dispose()
 
                  Dim html = File.ReadAllText(ziel)
                  For Each wert In {"Ein leiser Wasserkocher",
