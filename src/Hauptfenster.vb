@@ -397,6 +397,7 @@ Partial Public Class Hauptfenster
     Private Sub cmdFABack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFABack.Click
         pnlFAAnz.Visible = False
         pnlFA.Visible = True
+        tvControll.SelectedNode = Nothing
     End Sub
 
     Private Sub cmdFAAufg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFAAufg.Click
@@ -630,6 +631,7 @@ Partial Public Class Hauptfenster
         TWbool = True
         pnlTWAnz.Visible = False
         pnlTW.Visible = True
+        tvControll.SelectedNode = Nothing
     End Sub
 
     Private Sub cmdTWAnzAbl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdTWAnzAbl.Click
@@ -672,6 +674,7 @@ Partial Public Class Hauptfenster
         PWbool = True
         pnlPWAnz.Visible = False
         pnlPW.Visible = True
+        tvControll.SelectedNode = Nothing
     End Sub
 
     Private Sub cmdPWIdeeSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPWIdeeSave.Click
@@ -730,6 +733,7 @@ Partial Public Class Hauptfenster
     Private Sub cmdSFABack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSFABack.Click
         pnlSFAAnz.Visible = False
         pnlSFA.Visible = True
+        tvControll.SelectedNode = Nothing
         ' Die Anzeige des Eintrags hat SFAbool gelöscht; Aufgabenstellung schreibt nur mit SFAbool in tbSFABezeichnung.
         SFAbool = True
     End Sub
