@@ -90,8 +90,9 @@ Partial Public Class Hauptfenster
     ''' </summary>
     Public XDocDB As XDocument
     ''' <summary>
-    ''' Boolean fields start as False. Nothing in this file sets or resets them, so each keeps its
-    ''' last value for the lifetime of the form instance until other code changes it.
+    ''' Boolean fields start as False. Here only the display panels' Zurück handlers set a method's
+    ''' flag again; each keeps its last value for the lifetime of the form instance until other code
+    ''' changes it.
     ''' </summary>
     Public pNFDbool As Boolean
     Public TWbool As Boolean
