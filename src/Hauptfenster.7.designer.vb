@@ -929,7 +929,7 @@ Partial Class Hauptfenster
         'Hauptfenster
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(1084, 562)
         Me.Controls.Add(Me.pnlEDB)
         Me.Controls.Add(Me.pnlFA)

@@ -97,4 +97,28 @@ Public Class HauptfensterTests
                  Assert.Equal("FA: Heizung", H().tbFANameAnz.Text)
              End Sub)
     End Sub
+
+    ''' <summary>The control's bounds in the client area of the panel that holds it.</summary>
+    Private Shared Function LiegtIn(ByVal knopf As Control, ByVal panel As Control) As Boolean
+        Dim r = knopf.Bounds
+        Dim c = knopf.Parent
+        While c IsNot panel
+            r.Offset(c.Location)
+            c = c.Parent
+        End While
+        Return panel.ClientRectangle.Contains(r)
+    End Function
+
+    <Fact>
+    Public Sub KnöpfeLiegenImPanelUndPanelRechtsVomBaum()
+        Lauf(Sub()
+                 NeuesProjekt()
+                 Ereignis(H().cmdProjFA, "Click")
+                 Assert.True(LiegtIn(H().cmdFAadd, H().pnlFA) And LiegtIn(H().cmdFAWeg, H().pnlFA))
+                 Assert.True(H().pnlFA.Left >= H().tvControll.Right)
+                 Ereignis(H().cmdProjTR, "Click")
+                 Assert.True(LiegtIn(H().cmdTRrem, H().pnlTR))
+                 Assert.True(H().pnlTR.Left >= H().tvControll.Right)
+             End Sub)
+    End Sub
 End Class
