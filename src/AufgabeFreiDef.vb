@@ -52,7 +52,9 @@ Public Class AufgabeFreiDef
 
         If Aufgabenstellung.Visible = False Then
             Aufgabenstellung.Close()
-            If Hauptfenster.pNFDbool = True Then
+            If Hauptfenster.EDBBool = True Then
+                Hauptfenster.tbEDBAufName.Text = Name
+            ElseIf Hauptfenster.pNFDbool = True Then
                 Hauptfenster.tbpNFDAufName.Text = Name
             ElseIf Hauptfenster.TWbool = True Then
                 Hauptfenster.tbTWBezeichnung.Text = Name

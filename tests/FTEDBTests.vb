@@ -65,6 +65,18 @@ Public Class FTEDBTests
                  Forms.Aufgabenstellung.liTitel.SelectedItem = aufgabe
                  Forms.Aufgabenstellung.cmdAuswahl.PerformClick()
                  Assert.Equal(aufgabe, H().tbEDBAufName.Text)
+
+                 ' Eine neue Aufgabe über Neu im Auswahldialog kommt ebenso in das Feld und in den Eintrag.
+                 H().cmdEDBWahl.PerformClick()
+                 Forms.Aufgabenstellung.cmdNeu.PerformClick()
+                 Forms.AufgabeFreiDef.rtbBeschr.Text = "Tasse kühlt aus"
+                 Forms.AufgabeFreiDef.cmdSpeichern.PerformClick()
+                 Dim neu = Datei().Root.Elements("Eintrag").Last(Function(x) x.Element("ID").Value = "Aufg").Element("Titel").Value
+                 Assert.NotEqual(aufgabe, neu)
+                 Assert.Equal(neu, H().tbEDBAufName.Text)
+                 H().tbEDBName.Text = "Isolierbecher"
+                 H().cmdEDBSave.PerformClick()
+                 Assert.Equal(neu, Eintrag("Isolierbecher").Element("ZuAufg").Value)
              End Sub)
     End Sub
 
