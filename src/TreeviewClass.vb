@@ -750,7 +750,7 @@ Public Class TreeviewClass
                         Hauptfenster.tbAWDannAnz.Text = Z...<abstrDann>.Value
                         Hauptfenster.tbAWAberAnz.Text = Z...<abstrAber>.Value
 
-                        Hauptfenster.cbPara1Anz.Text = Nothing
+                        Hauptfenster.cbPara2Anz.Text = Nothing
                         Hauptfenster.cbPara1Anz.Text = Z...<Para1>.Value
                         Hauptfenster.cbPara2Anz.Text = Nothing
                         Hauptfenster.cbPara2Anz.Text = Z...<Para2>.Value

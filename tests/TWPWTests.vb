@@ -94,6 +94,31 @@ Public Class TWPWTests
     End Sub
 
     <Fact>
+    Public Sub BaumauswahlWarntNurBeiGleichenParametern()
+        Lauf(Sub()
+                 NeuesProjekt()
+                 H().cmdProjTW.PerformClick()
+                 TWSpeichern("B", 36, 39)
+                 H().cmdTWBack.PerformClick()
+                 TWSpeichern("A", 27, 36)
+                 Dim meldung As String = Nothing
+                 BeimDialog(Sub(dialog)
+                                meldung = dialog.Text
+                                dialog.Close()
+                            End Sub)
+                 ' Para2 von A (als zweiter TW nummeriert) ist Para1 von B: der Wechsel von A nach B bringt keine Meldung.
+                 For Each titel In {"TW: A (1)", "TW: B"}
+                     H().tvControll.SelectedNode = H().tvControll.Nodes(0).Nodes.Cast(Of TreeNode)().Single(Function(n) n.Text = titel)
+                 Next
+                 Assert.Null(meldung)
+                 Assert.Equal("12, Äquipotentialprinzip", H().lbPrin1NrAnz.Text)
+                 ' Zwei gleiche Parameter, vom Anwender gewählt, warnen weiter.
+                 H().cbPara2Anz.SelectedIndex = 35 ' 36 - Komplexität in der Struktur
+                 Assert.Equal("Fehler", meldung)
+             End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ZweiterTWNachZurückBekommtNummer()
         Lauf(Sub()
                  NeuesProjekt()
