@@ -156,10 +156,9 @@ Public Class reportfkt
                         Dim sg = Split(knoten.Value, "!=!")
                         Dim eintrag As String = sg(1)
 
-                        ' An empty string equals Nothing in VB comparison. Empty cells are
-                        ' therefore skipped and do not advance i, so the row grouping counts only
-                        ' non-empty cells.
-                        If sg(1) = Nothing Then
+                        ' sg(0) is the row index. The grid's last row is empty and is left out;
+                        ' every cell of the component rows is written, an empty one as an empty cell.
+                        If sg(0) = Uebereintrag.Descendants("Rows").Value - 1 Then
                         Else
                             If i = 0 Then
                                 Write.Write("<tr>" & vbCrLf)
@@ -314,7 +313,7 @@ Public Class reportfkt
                     Write.Write("System: " & Uebereintrag.Descendants("System").Value & "<br>" & vbCrLf)
                     Write.Write("Hauptfunktion: " & Uebereintrag.Descendants("Funktion").Value & "<br>" & vbCrLf)
                     Write.Write("Vorteil des Systems: " & Uebereintrag.Descendants("Vorteil").Value & "<br>" & vbCrLf)
-                    Write.Write("Nachteil des Systems: " & Uebereintrag.Descendants("nachteil").Value & "<br>" & vbCrLf)
+                    Write.Write("Nachteil des Systems: " & Uebereintrag.Descendants("Nachteil").Value & "<br>" & vbCrLf)
                     Write.Write("Konkurrierendes System: " & Uebereintrag.Descendants("KonSys").Value & "<br>" & vbCrLf)
                     Write.Write("Gewähltes Basissystem: " & Uebereintrag.Descendants("Basis").Value & "<br>" & vbCrLf)
                     Write.Write("Zu übertragende Eigenschaft: " & Uebereintrag.Descendants("Eig").Value & "<br>" & vbCrLf)
@@ -425,7 +424,7 @@ Public Class reportfkt
                         Write.Write(vbCrLf & "<H4>--><u>" & Abteilung.Descendants("Titel").Value & "</u> (Idee)</H4>" & vbCrLf)
                         Write.Write("Zum technischen Widerspruch: " & Abteilung.Descendants("Woher").Value & "<br>" & vbCrLf)
                         Write.Write("Gehört zur Aufgabe: " & Abteilung.Descendants("zu").Value & "<br>" & vbCrLf)
-                        Write.Write("Gewähltes Prinzip: " & Uebereintrag.Descendants("Gewaehlt").Value & "<br>" & vbCrLf)
+                        Write.Write("Gewähltes Prinzip: " & Abteilung.Descendants("Gewaehlt").Value & "<br>" & vbCrLf)
                         Write.Write(Abteilung.Descendants("Beschreibung").Value & "<br>" & vbCrLf)
                         Write.Write(vbCrLf & "</div>")
                         Write.Write("--------- <br>" & vbCrLf)
@@ -464,7 +463,7 @@ Public Class reportfkt
                         Write.Write(vbCrLf & "<H4>--><u>" & Abteilung.Descendants("Titel").Value & "</u> (Idee)</H4>" & vbCrLf)
                         Write.Write("Zum physikalischen Widerspruch: " & Abteilung.Descendants("Woher").Value & "<br>" & vbCrLf)
                         Write.Write("Gehört zur Aufgabe: " & Abteilung.Descendants("zu").Value & "<br>" & vbCrLf)
-                        Write.Write("Gewähltes Prinzip: " & Uebereintrag.Descendants("Gewaehlt").Value & "<br>" & vbCrLf)
+                        Write.Write("Gewähltes Prinzip: " & Abteilung.Descendants("Gewaehlt").Value & "<br>" & vbCrLf)
                         Write.Write(Abteilung.Descendants("Beschreibung").Value & "<br>" & vbCrLf)
                         Write.Write(vbCrLf & "</div>")
                         Write.Write("--------- <br>" & vbCrLf)
