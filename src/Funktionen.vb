@@ -3,8 +3,10 @@ Option Explicit On
 Public Class Funktionen
     Public Shared Function GetFileName(ByVal iPath As String) As String
         Dim SlPos As Long
-        ' A path without a backslash is returned unchanged. For example, "C:\Daten\Projekt.xml"
-        ' gives "Projekt.xml", and a path ending in "\" gives an empty string.
+        ' The system's separator counts as "\" too. A path without a separator is returned
+        ' unchanged. For example, "C:\Daten\Projekt.xml" or "/daten/Projekt.xml" gives "Projekt.xml",
+        ' and a path ending in a separator gives an empty string.
+        iPath = Replace(iPath, System.IO.Path.DirectorySeparatorChar, "\")
         If InStr(iPath, "\") = 0 Then GetFileName = iPath : Exit Function
         For SlPos = Len(iPath) To 1 Step -1
             If Mid$(iPath, SlPos, 1) = "\" Then
