@@ -2,6 +2,7 @@ Imports WindowsApplication.Hauptfenster
 Public Class EDB
 
     Public Shared Function save()
+        If TitelVergeben(Hauptfenster.tbEDBName.Text) Then Exit Function
         ' Single throws unless the document holds exactly one Datenbank element.
         Dim ecxDoc = Hauptfenster.XDocDB...<Datenbank>.Single
         Dim newelem As New XElement("Eintrag")

@@ -138,6 +138,7 @@ Public Class FA
     End Function
 
     Public Shared Function Save()
+        If TitelVergeben(Hauptfenster.tbFAName.Text) Then Exit Function
         Dim Knoten As TreeNode 'Neuer Knoten im Baum
         ' Single throws unless the document holds exactly one Datenbank element.
         Dim Datei As System.Xml.Linq.XElement = Hauptfenster.XDocDB...<Datenbank>.Single 'Element Datenbank holen
@@ -318,12 +319,12 @@ Public Class FA
     End Function
 
     Public Shared Function change() 'bestehenden Eintrag ersetzen
-        ' Matches every entry whose Titel equals the selected node's text.
+        ' Matches every entry whose Titel equals the selected node's text; the first is the one shown.
         Dim Alt As IEnumerable(Of System.Xml.Linq.XElement) = From B In Hauptfenster.XDocDB...<Datenbank>...<Eintrag>
                                                               Where B...<Titel>.Value = Hauptfenster.tvControll.SelectedNode.Text
                                                               Select B 'alten Eintrag suchen
-        ' Remove detaches every matching element, so duplicate titles are all dropped.
-        Alt.Remove() 'alten Eintrag entfernen
+        ' Only that first entry is replaced, so another entry under the same title stays.
+        Alt.Take(1).Remove() 'alten Eintrag entfernen
         ' The node is renamed before the new entry exists. If a later step throws, the tree and
         ' the file disagree.
         Hauptfenster.tvControll.SelectedNode.Text = Hauptfenster.tbFANameAnz.Text

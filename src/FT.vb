@@ -4,6 +4,7 @@ Public Class FT
     ''' Speichert einen FT neu in der .Xml-Datei 
     ''' </summary>
     Public Shared Function Save()
+        If TitelVergeben(Hauptfenster.tbFTName.Text) Then Exit Function
         Dim NewNode As TreeNode
 
         With Hauptfenster

@@ -16,6 +16,15 @@ Public Class Funktionen
         Next
     End Function
 
+    ''' <summary>
+    ''' True, after a message, when an entry already has this title. The title is the key of an
+    ''' entry and the text of its node, so the Save functions write no second entry under it.
+    ''' </summary>
+    Public Shared Function TitelVergeben(ByVal Titel As String) As Boolean
+        TitelVergeben = Hauptfenster.XDocDB...<Titel>.Any(Function(t) t.Value = Titel)
+        If TitelVergeben Then MsgBox("Der Name """ & Titel & """ ist bereits vergeben. Bitte einen anderen Namen wählen!", , "Fehler")
+    End Function
+
     Public Shared Function laden()
 
         ' Every entry's title is collected, so an entry whose ID is none of Proj, Idee or Aufg is
@@ -40,7 +49,7 @@ Public Class Funktionen
 
             ElseIf LADB.Descendants("ID").Value = "Idee" Then
                 Dim Zuweisung As String = LADB.Descendants("Woher").Value
-                If Not Zuweisung = "Frei definiert" Then
+                If StrComp(Zuweisung, "Frei definiert", CompareMethod.Text) <> 0 Then
                     ' If Woher matches no top-level node text, the idea is added nowhere; if
                     ' several nodes match, it is added under each.
                     For Each TreeNode As TreeNode In Hauptfenster.tvControll.Nodes(0).Nodes
@@ -55,7 +64,7 @@ Public Class Funktionen
 
             ElseIf LADB.Descendants("ID").Value = "Aufg" Then
                 Dim Zuweisung As String = LADB.Descendants("Woher").Value
-                If Not Zuweisung = "Frei Definiert" Then
+                If StrComp(Zuweisung, "Frei Definiert", CompareMethod.Text) <> 0 Then
                     For Each TreeNode As TreeNode In Hauptfenster.tvControll.Nodes(0).Nodes
                         If TreeNode.Text = Zuweisung Then
                             Dim Zahl As Integer = TreeNode.Index

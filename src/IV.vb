@@ -30,6 +30,7 @@ Public Class IV
     End Function
 
     Public Shared Function Save()
+        If TitelVergeben(Hauptfenster.tbIVName.Text) Then Exit Function
 
 
         ' Single throws unless the file holds exactly one Datenbank element, so every entry is
@@ -73,8 +74,8 @@ Public Class IV
         Dim elements = (From XElements In Hauptfenster.XDocDB.Descendants("Datenbank").Descendants("Eintrag") _
                     Where CStr(XElements.Descendants("Titel").Value) = (Hauptfenster.tvControll.SelectedNode.Text) Select XElements)
         ' The query is deferred and runs here, so this must come before the rename below, which
-        ' changes the text it matches. Every entry with this title is removed, whatever its ID.
-        elements.Remove()
+        ' changes the text it matches. Only the first entry with this title, the one shown, is removed.
+        elements.Take(1).Remove()
 
         'Das TreeView Element mit dem neuen Namen versehen
         Hauptfenster.tvControll.SelectedNode.Text = Hauptfenster.tbIVNameAnz.Text

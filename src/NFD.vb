@@ -5,6 +5,7 @@ Public Class NFD
     ''' node. Single() throws unless exactly one Datenbank element exists.
     ''' </summary>
     Public Shared Function Save()
+        If TitelVergeben(Hauptfenster.tbNFDName.Text) Then Exit Function
         Dim xeliste = Hauptfenster.XDocDB.Descendants("Datenbank").Single()
 
         Dim xeUnter = New XElement("Eintrag")

@@ -6,6 +6,7 @@ Imports System.Xml.Linq
 Public Class PWClass
 
     Public Shared Function PWSpeichern()
+        If Hauptfenster.mehrfach = False AndAlso TitelVergeben(Hauptfenster.tbPWName.Text) Then Exit Function
         ' After the first save, mehrfach is True, and every later save appends " (n)" to the typed
         ' name. For example, "Lager" with mehrfachCount 2 becomes "Lager (2)". The counter
         ' advances only when the method or sub-method differs from the last saved one, so repeated
@@ -211,11 +212,15 @@ Public Class PWClass
         Hauptfenster.lbPWPrin6Anz.Text = Hauptfenster.lbPrin6PW.Text
         Hauptfenster.lbPWPrinBez6Anz.Text = Hauptfenster.lbPrin6PWName.Text
         ' The sub-method field in the display panel is filled and enabled only for "Separation".
-        ' For any other method it is left as it was.
+        ' For any other method it is emptied and disabled, as MethodeAnz does.
         If Hauptfenster.tbPWMethAnz.Text = "Separation" Then
             Hauptfenster.tbPWUMethAnz.Text = Hauptfenster.cbUntermethode.Text
             Hauptfenster.cbPWUMethAnz.Enabled = True
             Hauptfenster.tbPWUMethAnz.Enabled = True
+        Else
+            Hauptfenster.tbPWUMethAnz.Text = Nothing
+            Hauptfenster.cbPWUMethAnz.Enabled = False
+            Hauptfenster.tbPWUMethAnz.Enabled = False
         End If
         ' The name is cleared only after being copied to tbPWNameAnz, so the display keeps the
         ' suffixed title.

@@ -100,6 +100,7 @@ Public Class Proj
         Hauptfenster.pnlTRAnz.Visible = False
         Hauptfenster.pnlFT.Visible = False
         Hauptfenster.pnlFTAnz.Visible = False
+        Hauptfenster.pnlEDB.Visible = False
         Hauptfenster.pnlpNFD.Visible = False
         Hauptfenster.pnlpNFDAnz.Visible = False
         Hauptfenster.pnlTW.Visible = False
@@ -159,6 +160,7 @@ Public Class Proj
         Hauptfenster.pnlTRAnz.Visible = False
         Hauptfenster.pnlFTAnz.Visible = False
         Hauptfenster.pnlFT.Visible = False
+        Hauptfenster.pnlEDB.Visible = False
         Hauptfenster.pnlpNFD.Visible = False
         Hauptfenster.pnlpNFDAnz.Visible = False
         Hauptfenster.pnlTW.Visible = False
@@ -238,6 +240,7 @@ Public Class Proj
         Hauptfenster.pnlTRAnz.Visible = False
         Hauptfenster.pnlFTAnz.Visible = False
         Hauptfenster.pnlFT.Visible = False
+        Hauptfenster.pnlEDB.Visible = False
         Hauptfenster.pnlpNFD.Visible = False
         Hauptfenster.pnlpNFDAnz.Visible = False
         Hauptfenster.pnlTW.Visible = False
@@ -320,6 +323,7 @@ Public Class Proj
         Hauptfenster.pnlTRAnz.Visible = False
         Hauptfenster.pnlFTAnz.Visible = False
         Hauptfenster.pnlFT.Visible = False
+        Hauptfenster.pnlEDB.Visible = False
         Hauptfenster.pnlpNFD.Visible = False
         Hauptfenster.pnlpNFDAnz.Visible = False
         Hauptfenster.pnlTW.Visible = False
@@ -401,6 +405,7 @@ Public Class Proj
         Hauptfenster.pnlTRAnz.Visible = False
         Hauptfenster.pnlFTAnz.Visible = False
         Hauptfenster.pnlFT.Visible = False
+        Hauptfenster.pnlEDB.Visible = False
         Hauptfenster.pnlpNFD.Visible = False
         Hauptfenster.pnlpNFDAnz.Visible = False
         Hauptfenster.pnlTW.Visible = False
@@ -490,6 +495,7 @@ Public Class Proj
         Hauptfenster.pnlTRAnz.Visible = False
         Hauptfenster.pnlFT.Visible = True
         Hauptfenster.pnlFTAnz.Visible = False
+        Hauptfenster.pnlEDB.Visible = False
         Hauptfenster.pnlpNFD.Visible = False
         Hauptfenster.pnlpNFDAnz.Visible = False
         Hauptfenster.pnlTW.Visible = False

@@ -270,10 +270,10 @@ Public Class Report
     Private Sub cmdPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPrint.Click
         Dim alles As New SaveFileDialog()
 
-        alles.Filter = "Office 2003 (*.doc)|*.doc|Office 2010 (*.docx)|*.docx|Open Office (*.odt)|*.odt|All files (*.*)|*.*"
+        alles.Filter = "Rich Text Format (*.rtf)|*.rtf|All files (*.*)|*.*"
         alles.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.Desktop)
         If alles.ShowDialog() = DialogResult.OK Then
-            ' SaveFile with only a path writes RTF whatever extension or filter was chosen. The
+            ' SaveFile with only a path writes RTF, the format the filter offers. The
             ' form closes only after a save; cancelling the dialog keeps it open.
             rtbVorschau.SaveFile(alles.FileName)
             Me.Close()
@@ -307,7 +307,7 @@ Public Class Report
                Where T.Descendants("Titel").Value() = str3
 
                 ' Starts at 1 so the table gets one row more than there are Item elements, e.g. 3
-                ' items give 4 rows.
+                ' items give 4 rows: a header row, then one row per Item.
                 Dim iTR = 1
                 For Each iT As XElement In allekTR.Descendants("Item")
                     iTR = iTR + 1
@@ -315,7 +315,7 @@ Public Class Report
                 Next
 
                 iPt = 4
-                Dim table As String = "\par "
+                Dim table As String = "\par ---Trimmen---\par Name: " & Mid(str3, 5) & "\par "
                 ' 5000 / 4 gives 1250 twips per cell, so the right cell edges fall at 1250, 2500,
                 ' 3750 and 5000.
                 Dim cellwidth As Integer = CInt(5000 / iPt)
@@ -327,7 +327,9 @@ Public Class Report
                     Next
 
                     table &= "\pard"
-                    table &= "\intbl \row "
+                    ' The header names the four parts of an Item; each later row holds one Item.
+                    Dim Zellen() As String = If(row1 = 1, {"Komponente", "Funktion", "Neuer Funktionsträger", "Trimmen-Regel"}, Split(allekTR.Descendants("Item")(row1 - 2).Value, "!=!"))
+                    table &= "\intbl " & Join(Zellen, "\cell ") & "\cell \row "
 
                 Next
                 table &= "\pard"
@@ -335,7 +337,8 @@ Public Class Report
                 Dim tmpRTF As String = rtbVorschau.Rtf
                 ' The table is spliced into the RTF just before the last "\par" that is followed
                 ' by the RTF's second-to-last character, not appended through Text, because RTF
-                ' control words set through Text would show as literal characters.
+                ' control words set through Text would show as literal characters. The other
+                ' entries are added with AppendText, which keeps this table.
                 rtbVorschau.Rtf = tmpRTF _
                     .Insert(tmpRTF _
                         .LastIndexOf("\par" & tmpRTF(tmpRTF.Length - 2)), table)
@@ -350,7 +353,7 @@ Public Class Report
                                     & "Nachteil: " & allekFT.Descendants("Nachteil").Value() & vbNewLine & "Konkurrierendes System: " & allekFT.Descendants("KonSys").Value() _
                                     & vbNewLine & "Basissystem: " & Mid(allekFT.Descendants("Basis").Value(), 3) & vbNewLine & "Zu übertragende Eigenschaft: " & allekFT.Descendants("Eig").Value() & vbNewLine & vbNewLine & vbNewLine
 
-                rtbVorschau.Text = rtbVorschau.Text + eFT
+                rtbVorschau.AppendText(eFT)
             ElseIf lvAuswahl.Items(esub).SubItems(1).Text = "pNFD" Then
 
             ElseIf lvAuswahl.Items(esub).SubItems(1).Text = "TW" Then
@@ -371,14 +374,14 @@ Public Class Report
                     Dim pri1 As String = Nothing
                     Dim pri2 As String = Nothing
                     Dim pri3 As String = Nothing
-                    rtbVorschau.Text = rtbVorschau.Text + eTW + pri0 & pri1 & pri2 & pri3 & vbNewLine & vbNewLine
+                    rtbVorschau.AppendText(eTW + pri0 & pri1 & pri2 & pri3 & vbNewLine & vbNewLine)
                 Else
                     Dim pri0 As String = Nothing
                     Dim pri1 As String = "1. Prinzip: " & allekTW.Descendants("Prin1").Value() & vbNewLine
                     Dim pri2 As String = "2. Prinzip: " & allekTW.Descendants("Prin2").Value() & vbNewLine
                     Dim pri3 As String = "3. Prinzip: " & allekTW.Descendants("Prin3").Value() & vbNewLine
                     Dim pri4 As String = "4. Prinzip: " & allekTW.Descendants("Prin4").Value() & vbNewLine
-                    rtbVorschau.Text = rtbVorschau.Text + eTW + pri0 & pri1 & pri2 & pri3 & pri4 & vbNewLine & vbNewLine
+                    rtbVorschau.AppendText(eTW + pri0 & pri1 & pri2 & pri3 & pri4 & vbNewLine & vbNewLine)
                 End If
 
             ElseIf lvAuswahl.Items(esub).SubItems(1).Text = "PW" Then
@@ -395,11 +398,11 @@ Public Class Report
                 If allekPW.Descendants("Untermethode").Value() <> "" Then
                     Dim untermethodePW As String = " --> " & allekPW.Descendants("Untermethode").Value()
                     Dim gMethPW As String = "Gewählte Methode: " & allekPW.Descendants("Methode").Value() & untermethodePW & vbNewLine & "Gefundene Prinzipien: " & allekPW.Descendants("Prin1").Value() & ", " & allekPW.Descendants("Prin2").Value() & ", " & allekPW.Descendants("Prin3").Value() & ", " & allekPW.Descendants("Prin4").Value() & ", " & allekPW.Descendants("Prin5").Value() & ", " & allekPW.Descendants("Prin6").Value() & vbNewLine
-                    rtbVorschau.Text = rtbVorschau.Text + ePW & gMethPW & vbNewLine & vbNewLine
+                    rtbVorschau.AppendText(ePW & gMethPW & vbNewLine & vbNewLine)
                 Else
                     Dim untermethodePW As String = ""
                     Dim gMethPW As String = "Gewählte Methode: " & allekPW.Descendants("Methode").Value() & untermethodePW & vbNewLine & "Gefundene Prinzipien: " & allekPW.Descendants("Prin1").Value() & ", " & allekPW.Descendants("Prin2").Value() & ", " & allekPW.Descendants("Prin3").Value() & ", " & allekPW.Descendants("Prin4").Value() & ", " & allekPW.Descendants("Prin5").Value() & ", " & allekPW.Descendants("Prin6").Value() & vbNewLine
-                    rtbVorschau.Text = rtbVorschau.Text + ePW & gMethPW & vbNewLine & vbNewLine
+                    rtbVorschau.AppendText(ePW & gMethPW & vbNewLine & vbNewLine)
                 End If
 
 
@@ -409,14 +412,14 @@ Public Class Report
                Where T.Descendants("Titel").Value() = str18
                 ' Start 6 skips "SFA: " in the title.
                 Dim eSFA As String = "---Stoff-Feld-Analyse---" & vbNewLine & "Name: " & Mid(allekSFA.Descendants("Titel").Value(), 6) & vbNewLine & "Zur Aufgabe: " & Mid(allekSFA.Descendants("ZuAufg").Value(), 4) & vbNewLine & "Feld: " & allekSFA.Descendants("F").Value() & vbNewLine & "Stoff 1: " & allekSFA.Descendants("S1").Value() & vbNewLine & "Stoff 2: " & allekSFA.Descendants("S2").Value() & vbNewLine & "Genutzer Standard: " & allekSFA.Descendants("Standard").Value() & vbNewLine
-                rtbVorschau.Text = rtbVorschau.Text + eSFA & vbNewLine & vbNewLine
+                rtbVorschau.AppendText(eSFA & vbNewLine & vbNewLine)
 
             ElseIf lvAuswahl.Items(esub).SubItems(1).Text = "A" Then
                 Dim str9 As String = "A: " + lvAuswahl.Items(esub).SubItems(0).Text
                 Dim allekA = From T In XDocDB.Descendants("Datenbank").Descendants("Eintrag")
                                 Where T.Descendants("Titel").Value() = str9
                 Dim eA As String = "---Aufgabe---" & vbNewLine & "Name: " & Mid(allekA.Descendants("Titel").Value(), 4) & vbNewLine & "Beschreibung: " & allekA.Descendants("Beschreibung").Value() & vbNewLine & "Gefunden durch: " & allekA.Descendants("Woher").Value() & vbNewLine
-                rtbVorschau.Text = rtbVorschau.Text + eA & vbNewLine & vbNewLine
+                rtbVorschau.AppendText(eA & vbNewLine & vbNewLine)
 
             ElseIf lvAuswahl.Items(esub).SubItems(1).Text = "I" Then
                 Dim strI As String = "I: " + lvAuswahl.Items(esub).SubItems(0).Text
@@ -428,11 +431,11 @@ Public Class Report
                 If allekI.Descendants("Gewaehlt").Value() <> "" Then
                     Dim Gew As String = "Gewähltes Prinzip: " & allekI.Descendants("Gewaehlt").Value() & vbNewLine
                     Dim iaf As String = "Zur Aufgabe: " & Mid(allekI.Descendants("zu").Value(), 4) & vbNewLine & "Gefunden durch: " & allekI.Descendants("Woher").Value() & vbNewLine
-                    rtbVorschau.Text = rtbVorschau.Text + eI & Gew & iaf & vbNewLine & vbNewLine
+                    rtbVorschau.AppendText(eI & Gew & iaf & vbNewLine & vbNewLine)
                 Else
                     Dim Gew As String = Nothing
                     Dim iaf As String = "Zur Aufgabe: " & Mid(allekI.Descendants("zu").Value(), 4) & vbNewLine & "Gefunden durch: " & allekI.Descendants("Woher").Value() & vbNewLine
-                    rtbVorschau.Text = rtbVorschau.Text + eI & Gew & iaf & vbNewLine & vbNewLine
+                    rtbVorschau.AppendText(eI & Gew & iaf & vbNewLine & vbNewLine)
                 End If
 
             End If

@@ -5,6 +5,7 @@ Public Class SFA
     ''' and switches to the display panel.
     ''' </summary>
     Public Shared Function Save()
+        If TitelVergeben(Hauptfenster.tbSFAName.Text) Then Exit Function
         Dim Gewaelt As String
         ' Single() throws unless the document holds exactly one Datenbank element.
         Dim dbelement As XElement = Hauptfenster.XDocDB.Descendants("Datenbank").Single()

@@ -83,6 +83,7 @@ Public Class TR
     End Function
 
     Public Shared Function Save()
+        If TitelVergeben(Hauptfenster.tbTRName.Text) Then Exit Function
         Dim xx As XElement = _
             (From A In Hauptfenster.XDocDB.Descendants("Datenbank")).Single
         Dim xxx As New XElement("Eintrag")
@@ -184,12 +185,12 @@ Public Class TR
     End Function
 
     Public Shared Function Change()
-        ' Every entry whose title matches the selected node is removed, not only the first.
+        ' Only the first entry whose title matches the selected node, the one shown, is removed.
         Dim Del As IEnumerable(Of XElement) = _
             From A In Hauptfenster.XDocDB.Descendants("Datenbank").Descendants("Eintrag")
             Where A.Descendants("Titel").Value = Hauptfenster.tvControll.SelectedNode.Text
             Select A
-        Del.Remove()
+        Del.Take(1).Remove()
 
         ' The node is renamed before the entry is rebuilt, so the tree already shows the new
         ' title.

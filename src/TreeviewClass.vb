@@ -846,11 +846,14 @@ Public Class TreeviewClass
                         Hauptfenster.lbPWPrinBez5Anz.Text = "- " & Funktionen.auslesen(Z...<Prin5>.Value)
                         Hauptfenster.lbPWPrin6Anz.Text = Z...<Prin6>.Value
                         Hauptfenster.lbPWPrinBez6Anz.Text = "- " & Funktionen.auslesen(Z...<Prin6>.Value)
-                        ' Only the exact text "Separation" enables the sub-method controls. This
-                        ' method sets them to True only and never disables them.
+                        ' Only the exact text "Separation" enables the sub-method controls; any
+                        ' other method disables them.
                         If Hauptfenster.tbPWMethAnz.Text = "Separation" Then
                             Hauptfenster.cbPWUMethAnz.Enabled = True
                             Hauptfenster.tbPWUMethAnz.Enabled = True
+                        Else
+                            Hauptfenster.cbPWUMethAnz.Enabled = False
+                            Hauptfenster.tbPWUMethAnz.Enabled = False
                         End If
                     ElseIf Z...<ID>.Value = "SFA" Then
 

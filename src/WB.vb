@@ -255,7 +255,7 @@ Public Class WB
         Dim n As Integer = 0
         ' Despite the names, this loop keeps the largest function total, and row n holds it. Each
         ' rating is a row's share of that total times 10, so totals 2, 4 and 8 rate 2.5, 5.0 and
-        ' 10.0. If every total is 0 the divisor is 0 and the ratings are not finite.
+        ' 10.0. If every total is 0, every rating is 0.0.
         Dim Min As Double = Hauptfenster.dgvWBFunkNorm.Rows(0).Cells(1).Value
         For Each m As DataGridViewRow In Hauptfenster.dgvWBFunkNorm.Rows
             If m.Cells(1).Value > Min Then
@@ -268,7 +268,7 @@ Public Class WB
             If x.Cells(0).Value <> "" Then
                 ' Format returns one-decimal text, which is converted back to a number when
                 ' plotted.
-                x.Cells(2).Value = Format((x.Cells(1).Value / kleinste) * 10, "0.0")
+                x.Cells(2).Value = Format(If(kleinste = 0, 0, (x.Cells(1).Value / kleinste) * 10), "0.0")
             End If
         Next
 
@@ -284,7 +284,7 @@ Public Class WB
         Dim kleinste2 As Double = Hauptfenster.dgvWBKostenNorm.Rows(n2).Cells(1).Value
         For Each z As DataGridViewRow In Hauptfenster.dgvWBKostenNorm.Rows
             If z.Cells(0).Value <> "" Then
-                z.Cells(2).Value = Format((z.Cells(1).Value / kleinste2) * 10, "0.0")
+                z.Cells(2).Value = Format(If(kleinste2 = 0, 0, (z.Cells(1).Value / kleinste2) * 10), "0.0")
             End If
         Next
         Dim k As Integer = 0
@@ -309,6 +309,9 @@ Public Class WB
 
             End If
         Next
+        For Each Objekt As IDisposable In {FunkGraph, endx, i, Font1, Font2, rechts, links}
+            Objekt.Dispose()
+        Next
 
 
     End Function
@@ -331,6 +334,7 @@ Public Class WB
     End Function
     'In Master Anzeigen Speichern
     Public Shared Function save()
+        If TitelVergeben(Hauptfenster.tbWBName.Text) Then Exit Function
         ' Single throws unless the document holds exactly one Datenbank element.
         Dim MainDoc = Hauptfenster.XDocDB.Descendants("Datenbank").Single()
         Dim Eintrag As New XElement("Eintrag")
@@ -364,8 +368,8 @@ Public Class WB
             End If
         Next
 
-        ' Appends a new entry without checking whether the title is already in use. The whole
-        ' document is then written to Pfad.
+        ' Appends the new entry; a title already in use was refused above. The whole document is
+        ' then written to Pfad.
         MainDoc.Add(Eintrag)
         Hauptfenster.XDocDB.Save(Hauptfenster.Pfad)
         Dim weiter As TreeNode
@@ -583,6 +587,36 @@ Public Class WB
         FunkGraph.DrawLine(i, 60, 50, 55, 50)
 
 
+        'kleinste 
+        Dim n As Integer = 0
+        Dim Min As Double = Hauptfenster.dgvWBFunkNormAnz.Rows(0).Cells(1).Value
+        For Each m As DataGridViewRow In Hauptfenster.dgvWBFunkNormAnz.Rows
+            If m.Cells(1).Value > Min Then
+                Min = m.Cells(1).Value
+                n = m.Index
+            End If
+        Next
+        Dim kleinste As Integer = Hauptfenster.dgvWBFunkNormAnz.Rows(n).Cells(1).Value
+        For Each x As DataGridViewRow In Hauptfenster.dgvWBFunkNormAnz.Rows
+            If x.Cells(0).Value <> "" Then
+                x.Cells(2).Value = Format(If(kleinste = 0, 0, (x.Cells(1).Value / kleinste) * 10), "0.0")
+            End If
+        Next
+
+        Dim n2 As Double = 0
+        Dim Min2 As Double = Hauptfenster.dgvWBKostenNormAnz.Rows(0).Cells(1).Value
+        For Each y As DataGridViewRow In Hauptfenster.dgvWBKostenNormAnz.Rows
+            If y.Cells(1).Value > Min2 Then
+                Min2 = y.Cells(1).Value
+                n2 = y.Index
+            End If
+        Next
+        Dim kleinste2 As Double = Hauptfenster.dgvWBKostenNormAnz.Rows(n2).Cells(1).Value
+        For Each z As DataGridViewRow In Hauptfenster.dgvWBKostenNormAnz.Rows
+            If z.Cells(0).Value <> "" Then
+                z.Cells(2).Value = Format(If(kleinste2 = 0, 0, (z.Cells(1).Value / kleinste2) * 10), "0.0")
+            End If
+        Next
         'Normwert aufzeichnen
         Dim MaxFunkNorm As Double = Hauptfenster.dgvWBFunkNormAnz.Rows(0).Cells(2).Value
         'Für diesen Fall auch die Ziffern auf den Achsen anpassen
@@ -600,42 +634,12 @@ Public Class WB
         A2iy = Format(A2iy, "0.0")
 
         ' In place of the fixed 10 and 5, these axis labels show the largest rating in cell 2 and
-        ' half of it, to one decimal.
+        ' half of it, to one decimal, read after the ratings above are computed.
         FunkGraph.DrawString(MaxKostenNorm.ToString, Font2, Brushes.Black, 260, 262, rechts)
         FunkGraph.DrawString(A2iy.ToString, Font2, Brushes.Black, 160, 262, rechts)
         FunkGraph.DrawString(MaxFunkNorm.ToString, Font2, Brushes.Black, 40, 50, rechts)
         FunkGraph.DrawString(A2ix, Font2, Brushes.Black, 40, 150, rechts)
 
-        'kleinste 
-        Dim n As Integer = 0
-        Dim Min As Double = Hauptfenster.dgvWBFunkNormAnz.Rows(0).Cells(1).Value
-        For Each m As DataGridViewRow In Hauptfenster.dgvWBFunkNormAnz.Rows
-            If m.Cells(1).Value > Min Then
-                Min = m.Cells(1).Value
-                n = m.Index
-            End If
-        Next
-        Dim kleinste As Integer = Hauptfenster.dgvWBFunkNormAnz.Rows(n).Cells(1).Value
-        For Each x As DataGridViewRow In Hauptfenster.dgvWBFunkNormAnz.Rows
-            If x.Cells(0).Value <> "" Then
-                x.Cells(2).Value = Format((x.Cells(1).Value / kleinste) * 10, "0.0")
-            End If
-        Next
-
-        Dim n2 As Double = 0
-        Dim Min2 As Double = Hauptfenster.dgvWBKostenNormAnz.Rows(0).Cells(1).Value
-        For Each y As DataGridViewRow In Hauptfenster.dgvWBKostenNormAnz.Rows
-            If y.Cells(1).Value > Min2 Then
-                Min2 = y.Cells(1).Value
-                n2 = y.Index
-            End If
-        Next
-        Dim kleinste2 As Double = Hauptfenster.dgvWBKostenNormAnz.Rows(n2).Cells(1).Value
-        For Each z As DataGridViewRow In Hauptfenster.dgvWBKostenNormAnz.Rows
-            If z.Cells(0).Value <> "" Then
-                z.Cells(2).Value = Format((z.Cells(1).Value / kleinste2) * 10, "0.0")
-            End If
-        Next
         Dim k As Integer = 0
         For Each A1 As DataGridViewRow In Hauptfenster.dgvWBFunkNormAnz.Rows
             If A1.Cells(0).Value <> Nothing Then
@@ -651,6 +655,9 @@ Public Class WB
 
             End If
         Next
+        For Each Objekt As IDisposable In {FunkGraph, endx, i, Font1, Font2, rechts, links}
+            Objekt.Dispose()
+        Next
 
 
     End Function
@@ -658,9 +665,9 @@ Public Class WB
         Dim MainDoc2 = From Doc In Hauptfenster.XDocDB.Descendants("Datenbank").Descendants("Eintrag")
                        Where (Doc...<Titel>.Value = Hauptfenster.tvControll.SelectedNode.Text)
                        Select Doc
-        ' Removes every Eintrag whose Titel matches the selected node, whatever its ID. The
+        ' Removes the first Eintrag whose Titel matches the selected node, the one shown. The
         ' rebuilt entry is then appended at the end of Datenbank.
-        MainDoc2.Remove()
+        MainDoc2.Take(1).Remove()
         ' Renaming the node keeps the tree in line with the new Titel.
         Hauptfenster.tvControll.SelectedNode.Text = Hauptfenster.tbWBNameAnz.Text
         Dim MainDoc = Hauptfenster.XDocDB.Descendants("Datenbank").Single()

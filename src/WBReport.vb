@@ -132,8 +132,8 @@ Public Class WBReport
                 zaehler = zaehler + 1
             End If
         Next
-        zaehler = WBReport.wbrep1.RowCount - 1
-        Dim funktionen(zaehler, 1) As String ' Name and level sum of every function
+        zaehler = WBReport.wbrep2.RowCount - 1
+        Dim funktionen(zaehler, 1) As String ' Name and level sum of every function, one slot per wbrep2 row
         Dim zeile As Integer = 0
         For Each row As DataGridViewRow In WBReport.wbrep2.Rows
             If row.Cells(0).Value <> "" Then
@@ -170,7 +170,8 @@ Public Class WBReport
                 End If
             End If
         Next
-        Dim wbrepPB As New Bitmap(WBReport.wbrepPB.Width, WBReport.wbrepPB.Height, WBReport.wbrepPB.CreateGraphics)
+        Dim Vorlage As Graphics = WBReport.wbrepPB.CreateGraphics
+        Dim wbrepPB As New Bitmap(WBReport.wbrepPB.Width, WBReport.wbrepPB.Height, Vorlage)
         Dim G As Graphics = Graphics.FromImage(wbrepPB) ' Set a new Graphics for the Picture Box 1
         Dim g1 As Graphics = Graphics.FromImage(wbrepPB)
         g1.Clear(Color.White)
@@ -240,7 +241,7 @@ Public Class WBReport
             If row.Cells(0).Value <> "" Then
                 ' The largest level sum becomes 10.0 and the rest a share of it; sums 6 and 3 give
                 ' 10.0 and 5.0.
-                row.Cells(2).Value = Format((row.Cells(1).Value() / ms) * 10, "0.0")
+                row.Cells(2).Value = Format(If(ms = 0, 0, (row.Cells(1).Value() / ms) * 10), "0.0")
             End If
 
         Next
@@ -257,7 +258,7 @@ Public Class WBReport
         For Each row As DataGridViewRow In WBReport.wbrep4.Rows
             If row.Cells(0).Value <> "" Then
                 ' Same scaling for cost: the dearest function gets 10.0.
-                row.Cells(2).Value = Format((row.Cells(1).Value() / ma) * 10, "0.0")
+                row.Cells(2).Value = Format(If(ma = 0, 0, (row.Cells(1).Value() / ma) * 10), "0.0")
             End If
         Next
         Dim marko As Integer = 0
@@ -282,6 +283,9 @@ Public Class WBReport
         Next
         ' The images_ folder under pfad must exist before saving.
         wbrepPB.Save(System.IO.Path.Combine(pfad, "images_" & projektname, "WB" & wb & ".jpg"))
+        For Each Objekt As IDisposable In {G, g1, Vorlage, Pen1, fntb, fntbold, strFormat, strFormat1, wbrepPB}
+            Objekt.Dispose()
+        Next
     End Function
 
     Public Shared Function maxi()

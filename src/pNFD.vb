@@ -5,6 +5,7 @@ Public Class pNFD
     ''' and fills it, so nNFDÄndSpeichern can edit the new entry right away.
     ''' </summary>
     Public Shared Function pNFDSpeichern()
+        If TitelVergeben(Hauptfenster.tbpNFDName.Text) Then Exit Function
         ' Single() throws unless exactly one Datenbank element exists.
         Dim xeliste = Hauptfenster.XDocDB.Descendants("Datenbank").Single()
 

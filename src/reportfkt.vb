@@ -33,7 +33,7 @@ Public Class reportfkt
 
         ' StreamWriter(path) overwrites an existing file and writes UTF-8, which matches the
         ' charset declared in the meta tag.
-        Dim Write As New System.IO.StreamWriter(SaveFileDialog1.FileName)
+        Using Write As New System.IO.StreamWriter(SaveFileDialog1.FileName)
         Write.Write("<html>" & vbCrLf &
                     "<body>" & vbCrLf &
                     "<meta http-equiv=""content-type"" content=""text/html; charset=utf-8"" />")
@@ -112,7 +112,7 @@ Public Class reportfkt
                 ElseIf Uebereintrag.Descendants("ID").Value = "FA" Then
                     Write.Write(vbCrLf & "<H3>-> <u>" & Uebereintrag.Descendants("Titel").Value & "</u> (Funktionsanalyse)</H3>" & vbCrLf)
                     Write.Write("Hauptsystem: " & Uebereintrag.Descendants("Sys").Value & "<br>" & vbCrLf)
-                    Write.Write("Hauptsystem: " & Uebereintrag.Descendants("Fkt").Value & "<br>" & vbCrLf)
+                    Write.Write("Hauptfunktion: " & Uebereintrag.Descendants("Fkt").Value & "<br>" & vbCrLf)
 
                     ' Collects the Komp names followed by the Super names. This order becomes the
                     ' header row of the interaction table.
@@ -525,8 +525,8 @@ Public Class reportfkt
         Write.Write(vbCrLf & "<br><H5>Dieser Report wurde mit der TRIZ Basissoftware erstellt. Für weitere Informationen besuchen Sie <a href=""http://www.innovationskurse.example"">Innovationskurse!</a></H5>")
         Write.Write("</body>" & vbCrLf & "</html>")
 
-        ' Close flushes the buffered text. The file on disk is complete only after this call.
-        Write.Close()
+        ' End Using flushes the buffered text and closes the file, also when a step above throws.
+        End Using
 
     End Function
 End Class

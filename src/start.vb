@@ -2,6 +2,8 @@ Imports System.Xml
 Public Class start
 
     Private Sub cmdNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNew.Click
+        ' An existing project file is overwritten only when the user agrees.
+        If System.IO.File.Exists(tbProjname.Text & ".xml") AndAlso MsgBox("Das Projekt """ & tbProjname.Text & """ besteht bereits. Überschreiben?", MsgBoxStyle.YesNo, "Neues Projekt") <> MsgBoxResult.Yes Then Exit Sub
         ' The stored path is relative ("name.xml"), so saving and reloading both resolve against
         ' the current working directory.
         SaveSetting("TRIZ Basic Software", "User", "Pfad001", tbProjname.Text & ".xml")
@@ -55,33 +57,41 @@ Public Class start
 
     Private Sub cmdload_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdload.Click
         Dim Datei As String
-        Dim openFileDialog As OpenFileDialog = New OpenFileDialog
-        With openFileDialog
-            .Filter = "XML-Datein(*.xml)|*.xml"
-            .FilterIndex = 1
-            .FileName = ""
-            .InitialDirectory = Application.StartupPath
-            .Title = "Öffnen..."
-            ' Cancelling leaves the settings and the main window unchanged.
-            If .ShowDialog() <> DialogResult.OK Then Exit Sub
-        End With
-        SaveSetting("TRIZ Basic Software", "User", "Pfad001", openFileDialog.FileName)
+        Using openFileDialog As OpenFileDialog = New OpenFileDialog
+            With openFileDialog
+                .Filter = "XML-Datein(*.xml)|*.xml"
+                .FilterIndex = 1
+                .FileName = ""
+                .InitialDirectory = Application.StartupPath
+                .Title = "Öffnen..."
+                ' Cancelling leaves the settings and the main window unchanged.
+                If .ShowDialog() <> DialogResult.OK Then Exit Sub
+            End With
+            ' Read first: a file that cannot be read as XML leaves the settings unchanged and this
+            ' dialog open.
+            Try
+                Hauptfenster.XDocDB = System.Xml.Linq.XDocument.Load(openFileDialog.FileName) 'Laden in Dokument
+            Catch ex As Exception
+                MsgBox(ex.Message, , "Fehler")
+                Exit Sub
+            End Try
+            SaveSetting("TRIZ Basic Software", "User", "Pfad001", openFileDialog.FileName)
 
-        Hauptfenster.Pfad = "" & GetSetting("TRIZ Basic Software", "User", "Pfad001")
-        Me.Close()
+            Hauptfenster.Pfad = "" & GetSetting("TRIZ Basic Software", "User", "Pfad001")
+            Me.Close()
 
-        Hauptfenster.Enabled = True
-        Hauptfenster.TopMost = True
-        Hauptfenster.TopMost = False
-        Dim asdf As String = GetFileName(openFileDialog.FileName)
-        Dim lngth As Integer = asdf.Length
-        ' Drops the last four characters, the ".xml" extension: "Projekt1.xml" (12 characters)
-        ' gives "Projekt1".
-        Datei = Mid(asdf, 1, lngth - 4)
-        Hauptfenster.Text = ("TRIZ Basic Software ||| Projekt: " & Datei)
-        Hauptfenster.tvControll.Nodes.Item(0).Text = (Datei)
+            Hauptfenster.Enabled = True
+            Hauptfenster.TopMost = True
+            Hauptfenster.TopMost = False
+            Dim asdf As String = GetFileName(openFileDialog.FileName)
+            Dim lngth As Integer = asdf.Length
+            ' Drops the last four characters, the ".xml" extension: "Projekt1.xml" (12 characters)
+            ' gives "Projekt1".
+            Datei = Mid(asdf, 1, lngth - 4)
+            Hauptfenster.Text = ("TRIZ Basic Software ||| Projekt: " & Datei)
+            Hauptfenster.tvControll.Nodes.Item(0).Text = (Datei)
 
-        Hauptfenster.XDocDB = System.Xml.Linq.XDocument.Load(openFileDialog.FileName) 'Laden in Dokument
-        laden()
+            laden()
+        End Using
     End Sub
 End Class

@@ -71,6 +71,8 @@ Public Class FATests
         Lauf(Sub()
                  FAAnlegen()
                  H().cmdFASave.PerformClick()
+                 ' Ein zweiter Eintrag unter demselben Titel, wie ihn eine ältere Datei haben kann.
+                 H().XDocDB.Root.Add(XElement.Parse("<Eintrag><Titel>FA: Kaffeemaschine</Titel><ID>FA</ID><Sys>alt</Sys></Eintrag>"))
                  ' Die gespeicherten Markierungen geben Träger und Objekte.
                  H().tcFAAnz.SelectedIndex = 2
                  Assert.Equal({"Heizung", "Pumpe"}, H().cbFAFktTraegerAnz.Items.Cast(Of String).ToArray())
@@ -96,7 +98,8 @@ Public Class FATests
                  Ereignis(H().tbFANameAnz, "Leave")
                  H().cmdFAChange.PerformClick()
 
-                 Assert.Null(Eintrag("FA: Kaffeemaschine"))
+                 ' Nur der gezeigte Eintrag ist ersetzt, der zweite unter dem alten Titel bleibt.
+                 Assert.Equal("alt", Eintrag("FA: Kaffeemaschine").Element("Sys").Value)
                  Dim fa = Eintrag("FA: Espressomaschine")
                  Assert.Equal({"Heizung", "Tank", "Pumpe", "Filter"}, fa.Elements("Komp").Select(Function(x) x.Value).ToArray())
                  Assert.Equal({"Filter!=!reinigt!=!Wasser"}, fa.Elements("Item").Select(Function(x) x.Value).ToArray())

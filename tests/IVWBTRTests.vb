@@ -62,14 +62,18 @@ Public Class IVWBTRTests
                  Assert.Equal({"Becher hält Kaffee", "Deckel schützt Kaffee"}, Spalte(H().dgvWBMain, 0))
                  Assert.Equal({"Becher", "Kaffee", "Deckel", "Hand"}, Spalte(H().dgvWBKosten, 0))
                  ' A2 zählt 1, B zählt A1 + 2 = 4; Kosten mit Punkt und Komma.
-                 H().dgvWBMain.Rows(0).Cells(1).Value = "A2"
-                 H().dgvWBMain.Rows(1).Cells(1).Value = "B"
                  Dim Kosten = {{"1,5", "2", "0.5"}, {"1", "1", "0"}, {"0.5", "0,5", "1"}, {"0", "0", "0"}}
                  For z = 0 To 3
                      For s = 0 To 2
                          H().dgvWBKosten.Rows(z).Cells(s + 1).Value = Kosten(z, s)
                      Next
                  Next
+                 ' Noch keine Funktion bewertet: jede Funktion steht auf 0.
+                 H().tcBWMain.SelectedIndex = 1
+                 Assert.Equal(Enumerable.Repeat(Format(0, "0.0"), 4).ToArray(), Spalte(H().dgvWBFunkNorm, 2))
+                 H().tcBWMain.SelectedIndex = 0
+                 H().dgvWBMain.Rows(0).Cells(1).Value = "A2"
+                 H().dgvWBMain.Rows(1).Cells(1).Value = "B"
                  Dim Funk = {"2.5", "0.0", "10.0", "0.0"}.Select(Function(x) Format(Val(x), "0.0")).ToArray()
                  Dim Kost = {"10.0", "5.0", "5.0", "0.0"}.Select(Function(x) Format(Val(x), "0.0")).ToArray()
                  H().tcBWMain.SelectedIndex = 1

@@ -103,6 +103,21 @@ Public Class NFDTests
                  h1.cmdpNFDWahl.PerformClick()
                  Forms.Aufgabenstellung.cmdAuswahl.PerformClick()
                  Assert.Equal(aufgabe, h1.tbpNFDAufName.Text)
+
+                 ' Ein vergebener Titel wird nicht ein zweites Mal gespeichert: der Eintrag "Krug" bleibt, wie er ist.
+                 h1.tbpNFDName.Text = "PNFD: Krug"
+                 h1.rtbp9FDSuperVor.Text = "anders"
+                 Dim meldung As String = Nothing
+                 BeimDialog(Sub(dialog)
+                                meldung = dialog.Text
+                                dialog.Close()
+                            End Sub)
+                 h1.cmdpNFDSave.PerformClick()
+                 Assert.Equal("Fehler", meldung)
+                 Assert.Equal(1, Datei().Root.Elements("Eintrag").Count(Function(x) x.Element("Titel").Value = "PNFD: Krug"))
+                 Assert.Equal("neu", Eintrag("PNFD: Krug").Element("SuperVor").Value)
+                 Assert.True(h1.pnlpNFD.Visible And Not h1.pnlpNFDAnz.Visible)
+
                  h1.tvControll.SelectedNode = h1.tvControll.Nodes(0).Nodes.Cast(Of TreeNode)().Single(Function(n) n.Text = "PNFD: Krug")
                  Assert.True(h1.pnlpNFDAnz.Visible And Not h1.cmdPNFDBack.Visible)
              End Sub)

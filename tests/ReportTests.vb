@@ -11,12 +11,12 @@ Public Class ReportTests
                  db.Root.Add(
                      <Eintrag><Titel>NFD: Kessel</Titel><ID>NFD</ID><Jetzt>heute</Jetzt><SysJetzt>Kessel heute</SysJetzt><SubJetzt>Heizspirale</SubJetzt><SuperJetzt>Küche</SuperJetzt>
                          <Vor>gestern</Vor><SysVor>Topf</SysVor><SubVor>Boden</SubVor><SuperVor>Herd</SuperVor><Nach>morgen</Nach><SysNach>Induktion</SysNach><SubNach>Spule</SubNach><SuperNach>Smart Home</SuperNach></Eintrag>,
-                     <Eintrag><Titel>FA: Kessel</Titel><ID>FA</ID><Sys>Wasserkocher</Sys><Fkt>Wasser erhitzen</Fkt><Komp>Heizer</Komp><Komp>Deckel</Komp><Super>Wasser</Super><Rows>4</Rows>
+                     <Eintrag><Titel>FA: Kessel</Titel><ID>FA</ID><Sys>Wasserkocher</Sys><Fkt>Wasser erhitzen</Fkt><Komp>Heizer</Komp><Komp>Deckel</Komp><Komp>Schalter</Komp><Komp>Kabel</Komp><Super>Wasser</Super><Rows>4</Rows>
                          <Cell>0!=!Heizer</Cell><Cell>0!=!-</Cell><Cell>0!=!</Cell><Cell>0!=!+</Cell><Cell>1!=!Deckel</Cell><Cell>1!=!+</Cell><Cell>1!=!-</Cell><Cell>1!=!+</Cell>
                          <Cell>2!=!Wasser</Cell><Cell>2!=!</Cell><Cell>2!=!</Cell><Cell>2!=!-</Cell><Cell>3!=!</Cell><Cell>3!=!</Cell><Cell>3!=!</Cell><Cell>3!=!</Cell>
                          <Item>Heizer!=!heizt!=!Wasser</Item><Item>Deckel!=!hält!=!Wasser</Item></Eintrag>,
                      <Eintrag><Titel>WB: Kessel</Titel><ID>WB</ID><VonFA>FA: Kessel</VonFA><Main>Heizer heizt Wasser!=!B</Main><Main>Deckel hält Wasser!=!A1</Main>
-                         <Cost>Heizer!=!1,5!=!2!=!0.5</Cost><Cost>Deckel!=!1!=!0,5!=!0</Cost></Eintrag>,
+                         <Cost>Heizer!=!1,5!=!2!=!0.5</Cost><Cost>Deckel!=!1!=!0,5!=!0</Cost><Cost>Schalter!=!0!=!0!=!1</Cost><Cost>Kabel!=!0!=!0!=!1</Cost></Eintrag>,
                      <Eintrag><Titel>SFA: Kalk</Titel><ID>SFA</ID><ZuAufg>Deckel klappert</ZuAufg><F>Wärme</F><S1>Wasser</S1><S2>Kalk</S2><Standard>Standard 2.1.2</Standard></Eintrag>,
                      <Eintrag><Titel>TW: Leistung</Titel><ID>TW</ID><ZuAufg>Deckel klappert</ZuAufg><TW1Wenn>mehr Watt</TW1Wenn><TW1Dann>schneller</TW1Dann><TW1Aber>lauter</TW1Aber>
                          <TW2Wenn>weniger Watt</TW2Wenn><TW2Dann>leiser</TW2Dann><TW2Aber>langsamer</TW2Aber><Gewaehlt>TW1</Gewaehlt><abstrWenn>Leistung steigt</abstrWenn>

@@ -13,6 +13,32 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub NeuesProjektÜberschreibtBestehendesNurNachFrage()
+        Lauf(Sub()
+                 Dim ordner = Path.Combine(Path.GetTempPath(), "triz-" & Guid.NewGuid().ToString("N"))
+                 Directory.CreateDirectory(ordner)
+                 Environment.CurrentDirectory = ordner
+                 Dim alt = "<Datenbank><Eintrag><Titel>Projekt</Titel><ID>Proj</ID><Projekt>Wichtig</Projekt></Eintrag></Datenbank>"
+                 File.WriteAllText(Path.Combine(ordner, "Kaffee.xml"), alt)
+                 Dim frage As String = Nothing
+                 BeimDialog(Sub(dialog)
+                                Forms.start.tbProjname.Text = "Kaffee"
+                                ' Die Frage wird mit Schließen, also nicht mit Ja, beantwortet.
+                                BeimDialog(Sub(f)
+                                               frage = f.Text
+                                               f.Close()
+                                           End Sub, Function(f) f IsNot Forms.start And f.Modal)
+                                Forms.start.cmdNew.PerformClick()
+                                Forms.start.Close()
+                            End Sub)
+                 H().Show()
+                 Assert.Equal("Neues Projekt", frage)
+                 Assert.Equal(alt, File.ReadAllText(Path.Combine(ordner, "Kaffee.xml")))
+                 Assert.False(H().Enabled)
+             End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ProjektLadenSetztJedenEintragAnSeinenPlatz()
         Lauf(Sub()
                  Dim pfad = Path.Combine(Path.GetTempPath(), "triz-laden-" & Guid.NewGuid().ToString("N") & ".xml")
