@@ -328,7 +328,7 @@ Public Class Report
 
                     table &= "\pard"
                     ' The header names the four parts of an Item; each later row holds one Item.
-                    Dim Zellen() As String = If(row1 = 1, {"Komponente", "Funktion", "Neuer Funktionsträger", "Trimmen-Regel"}, Split(allekTR.Descendants("Item")(row1 - 2).Value, "!=!"))
+                    Dim Zellen() As String = If(row1 = 1, {"Komponente", "Funktion", "Neuer Funktionstr\'e4ger", "Trimmen-Regel"}, Split(allekTR.Descendants("Item")(row1 - 2).Value, "!=!"))
                     table &= "\intbl " & Join(Zellen, "\cell ") & "\cell \row "
 
                 Next
