@@ -12,7 +12,7 @@ Public Class TWClass
     ''' node, and switches from the input panel to the display panel showing the same values.
     ''' </summary>
     Public Shared Function TWSpeicher()
-        ' Later saves of the session get a number through mehrfach.
+        ' A title in use is refused on the first save; later saves of the session are numbered below.
         If Hauptfenster.mehrfach = False AndAlso TitelVergeben(Hauptfenster.tbTWName.Text) Then Exit Function
         If Hauptfenster.mehrfach = True Then
             ' After the first save in a session, each later title gets the running count appended.
