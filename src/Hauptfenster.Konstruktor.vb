@@ -6,10 +6,10 @@ Partial Public Class Hauptfenster
     ''' an empty string means no folder was saved yet.
     ''' </summary>
     Public Pfad As String = GetSetting("TRIZ Basic Software", "User", "Pfad001", "")
-    Public FAInt As Boolean = False                         ' Student wants to formulate function attributes interactively
-    Public links As Boolean = False                         ' Student is working at column 1 (profile links)
-    Public mehrfach As Boolean = False                      ' Student is working with more than one experts
-    Public mehrfachCount As Integer = 1                     ' Counter that indicates how often you switched to a different persona
+    Public FAInt As Boolean = False                         ' False while FA rebuilds an interaction grid
+    Public links As Boolean = False                         ' False while a right click selects a tree node, so its entry is not shown
+    Public mehrfach As Boolean = False                      ' Set by the first TW or PW save; later saves of that method are numbered
+    Public mehrfachCount As Integer = 1                     ' The number that the next such save appends to its title
 
     Public Sub New()
         InitializeComponent()
