@@ -32,11 +32,7 @@ Public Class Funktionen
         Dim AListe = From t In Hauptfenster.XDocDB.Descendants("Datenbank").Descendants("Eintrag") _
                     Select t.Descendants("Titel").Value
 
-        AListe.ToList()
-
-        For Each TitelA In AListe
-
-            Dim Titel = TitelA
+        For Each Titel In AListe
 
             ' Entries with equal titles all match here, and the Value reads below take the first
             ' matching element, so the first such entry decides where every copy goes.
@@ -55,7 +51,7 @@ Public Class Funktionen
                     For Each TreeNode As TreeNode In Hauptfenster.tvControll.Nodes(0).Nodes
                         If TreeNode.Text = Zuweisung Then
                             Dim Zahl As Integer = TreeNode.Index
-                            Hauptfenster.tvControll.Nodes(0).Nodes(Zahl).Nodes.Add(TitelA)
+                            Hauptfenster.tvControll.Nodes(0).Nodes(Zahl).Nodes.Add(Titel)
                         End If
                     Next
                 Else : Hauptfenster.tvControll.Nodes(0).Nodes.Add(Titel)
@@ -81,30 +77,28 @@ Public Class Funktionen
         Next
         ' Nodes(1) is filled with "Aufg" titles and Nodes(2) with "Idee" titles, so the tree needs
         ' at least three root nodes.
-        Dim ListeIde = From t In Hauptfenster.XDocDB.Descendants("Datenbank").Descendants("Eintrag") _
+        Dim ListeAufg = From t In Hauptfenster.XDocDB.Descendants("Datenbank").Descendants("Eintrag") _
                    Where t.Descendants("ID").Value = "Aufg" _
                    Select t.Descendants("Titel").Value
 
-        ListeIde.ToList()
-        For Each Ider In ListeIde
-            Hauptfenster.tvControll.Nodes(1).Nodes.Add(Ider)
+        For Each Aufg In ListeAufg
+            Hauptfenster.tvControll.Nodes(1).Nodes.Add(Aufg)
         Next
 
-        Dim ListeAufg = From t In Hauptfenster.XDocDB.Descendants("Datenbank").Descendants("Eintrag") _
+        Dim ListeIdee = From t In Hauptfenster.XDocDB.Descendants("Datenbank").Descendants("Eintrag") _
                    Where t.Descendants("ID").Value = "Idee" _
                    Select t.Descendants("Titel").Value
 
-        ListeAufg.ToList()
-        For Each Aufg In ListeAufg
-            Hauptfenster.tvControll.Nodes(2).Nodes.Add(Aufg)
+        For Each Idee In ListeIdee
+            Hauptfenster.tvControll.Nodes(2).Nodes.Add(Idee)
         Next
     End Function
 
     Public Shared Function knoten(ByVal titel As String, ByVal titelneu As String)
         ' Only the first three root nodes are searched, and only two levels below each; every node
         ' whose text equals titel is renamed, not just the first.
-        For Node3 = 0 To 2
-            For Each Node0 As TreeNode In Hauptfenster.tvControll.Nodes(Node3).Nodes
+        For i = 0 To 2
+            For Each Node0 As TreeNode In Hauptfenster.tvControll.Nodes(i).Nodes
                 If Node0.Text = titel Then
                     Node0.Text = titelneu
                 End If
