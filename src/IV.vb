@@ -72,7 +72,7 @@ Public Class IV
     Public Shared Function Change()
         'Der Node wird aus dem XML gelöscht und danach einfach neu eingetragen, mit dem neuen Namen.
         Dim elements = (From XElements In Hauptfenster.XDocDB.Descendants("Datenbank").Descendants("Eintrag") _
-                    Where CStr(XElements.Descendants("Titel").Value) = (Hauptfenster.tvControll.SelectedNode.Text) Select XElements)
+                    Where XElements.Descendants("Titel").Value = Hauptfenster.tvControll.SelectedNode.Text Select XElements)
         ' The query is deferred and runs here, so this must come before the rename below, which
         ' changes the text it matches. Only the first entry with this title, the one shown, is removed.
         elements.Take(1).Remove()

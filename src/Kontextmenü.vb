@@ -17,7 +17,7 @@ Public Class Kontextmenü
 
         '''''''''''''''''''''''''''''''''XML
         Dim elements = (From XElements In Hauptfenster.XDocDB.Descendants("Datenbank").Descendants("Eintrag") _
-                    Where CStr(XElements.Descendants("Titel").Value) = (Titel) Select XElements)
+                    Where XElements.Descendants("Titel").Value = Titel Select XElements)
         ' Every Eintrag with this title is removed, whatever its type.
         elements.Remove()
 

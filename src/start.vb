@@ -83,11 +83,11 @@ Public Class start
             Hauptfenster.Enabled = True
             Hauptfenster.TopMost = True
             Hauptfenster.TopMost = False
-            Dim asdf As String = GetFileName(openFileDialog.FileName)
-            Dim lngth As Integer = asdf.Length
+            Dim Dateiname As String = GetFileName(openFileDialog.FileName)
+            Dim lngth As Integer = Dateiname.Length
             ' Drops the last four characters, the ".xml" extension: "Projekt1.xml" (12 characters)
             ' gives "Projekt1".
-            Datei = Mid(asdf, 1, lngth - 4)
+            Datei = Mid(Dateiname, 1, lngth - 4)
             Hauptfenster.Text = ("TRIZ Basic Software ||| Projekt: " & Datei)
             Hauptfenster.tvControll.Nodes.Item(0).Text = (Datei)
 
