@@ -268,8 +268,6 @@ Public Class Proj
                        Where T.Descendants("ID").Value = "FA"
                        Select T.Descendants("Titel").Value
 
-        Dim Titellist As List(Of String) = Database.ToList
-
         ' Clearing first keeps the titles from piling up each time this panel is opened again.
         Hauptfenster.cbIVinh.Items.Clear()
         ' Database is a deferred LINQ query, so this loop reads XDocDB as it is at this moment.
@@ -347,8 +345,6 @@ Public Class Proj
         Dim Database = From T As XElement In Hauptfenster.XDocDB.Descendants("Datenbank").Descendants("Eintrag")
                        Where T.Descendants("ID").Value = "FA"
                        Select T.Descendants("Titel").Value
-
-        Dim Titellist As List(Of String) = Database.ToList
 
         Hauptfenster.cbWBinh.Items.Clear()
         For Each Titel In Database
@@ -430,8 +426,6 @@ Public Class Proj
                        Where T.Descendants("ID").Value = "FA"
                        Select T.Descendants("Titel").Value
 
-        Dim Titellist As List(Of String) = Database.ToList
-
         Hauptfenster.cbTRinh.Items.Clear()
         For Each Titel In Database
             Hauptfenster.cbTRinh.Items.Add(Titel)
@@ -456,7 +450,6 @@ Public Class Proj
     Shared Function FT()
 
         'Reset Ft-Controls
-        Hauptfenster.tbFTName.Text = Nothing
         Hauptfenster.tbFTName.Text = Nothing
         Hauptfenster.tbFTSys.Text = Nothing
         Hauptfenster.tbFTFkt.Text = Nothing

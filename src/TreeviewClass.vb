@@ -175,15 +175,15 @@ Public Class TreeviewClass
                         Hauptfenster.tbFASysAnz.Text = Z...<Sys>.Value
                         Hauptfenster.rtbFAHfktAnz.Text = Z...<Fkt>.Value
 
-                        ' ccc indexes the row just added. This relies on the grid holding no data
-                        ' rows after Clear, so Rows.Add places the new row at index ccc.
-                        Dim ccc = 0
+                        ' Zeile indexes the row just added. This relies on the grid holding no data
+                        ' rows after Clear, so Rows.Add places the new row at index Zeile.
+                        Dim Zeile = 0
                         Hauptfenster.dgvFAKompKompAnz.Rows.Clear()
 
                         For Each Var In Z...<Komp>
                             Hauptfenster.dgvFAKompKompAnz.Rows.Add()
-                            Hauptfenster.dgvFAKompKompAnz.Rows(ccc).Cells(0).Value = Var.Value
-                            ccc += 1
+                            Hauptfenster.dgvFAKompKompAnz.Rows(Zeile).Cells(0).Value = Var.Value
+                            Zeile += 1
                         Next
                         ' This removes the default selection highlight from the first cell. With
                         ' no <Komp> elements, Rows(0) exists only if the grid keeps a new-row
@@ -192,13 +192,13 @@ Public Class TreeviewClass
                         Hauptfenster.dgvFAKompKompAnz.Rows(0).Cells(0).Selected = False
 
 
-                        ccc = 0
+                        Zeile = 0
                         Hauptfenster.dgvFAKompSuperAnz.Rows.Clear()
 
                         For Each Var In Z...<Super>
                             Hauptfenster.dgvFAKompSuperAnz.Rows.Add()
-                            Hauptfenster.dgvFAKompSuperAnz.Rows(ccc).Cells(0).Value = Var.Value
-                            ccc += 1
+                            Hauptfenster.dgvFAKompSuperAnz.Rows(Zeile).Cells(0).Value = Var.Value
+                            Zeile += 1
                         Next
                         ' The same rule as for dgvFAKompKompAnz applies: with no <Super> elements,
                         ' this line can end the method before the interaction grid is built.
@@ -344,8 +344,6 @@ Public Class TreeviewClass
                             Where A1.<ID>.Value = "FA"
                             Select A1.<Titel>.Value
 
-                        VD.ToList()
-
                         ' The combo lists every FA entry title, re-read from the document on each
                         ' display, so FA entries added since the last display appear. <VonFA> then
                         ' sets the shown text.
@@ -354,22 +352,22 @@ Public Class TreeviewClass
                             Hauptfenster.cbIVinhAnz.Items.Add(Var)
                         Next
                         Hauptfenster.cbIVinhAnz.Text = Z...<VonFA>.Value
-                        Dim jjj = 0
+                        Dim Zeile = 0
                         Hauptfenster.dgvIVMainAnz.Rows.Clear()
                         ' Each <Row> is "a!=!b!=!c!=!d". The inner Try keeps short rows: cells up
-                        ' to the missing part are filled, and the rest stay empty. jjj still
+                        ' to the missing part are filled, and the rest stay empty. Zeile still
                         ' advances, so the next <Row> lands on its own line.
                         For Each VAR In Z...<Row>
                             Hauptfenster.dgvIVMainAnz.Rows.Add()
                             Dim ITEM = Split(VAR.Value, "!=!")
                             Try
-                                Hauptfenster.dgvIVMainAnz.Rows(jjj).Cells(0).Value = ITEM(0)
-                                Hauptfenster.dgvIVMainAnz.Rows(jjj).Cells(1).Value = ITEM(1)
-                                Hauptfenster.dgvIVMainAnz.Rows(jjj).Cells(2).Value = ITEM(2)
-                                Hauptfenster.dgvIVMainAnz.Rows(jjj).Cells(3).Value = ITEM(3)
+                                Hauptfenster.dgvIVMainAnz.Rows(Zeile).Cells(0).Value = ITEM(0)
+                                Hauptfenster.dgvIVMainAnz.Rows(Zeile).Cells(1).Value = ITEM(1)
+                                Hauptfenster.dgvIVMainAnz.Rows(Zeile).Cells(2).Value = ITEM(2)
+                                Hauptfenster.dgvIVMainAnz.Rows(Zeile).Cells(3).Value = ITEM(3)
                             Catch ex As Exception
                             End Try
-                            jjj += 1
+                            Zeile += 1
                         Next
                         ' RowCount - 2 is the last row added from <Row> when the grid keeps its
                         ' new-row line. With 5 <Row> elements RowCount is 6, and row 4 is removed.
@@ -417,8 +415,6 @@ Public Class TreeviewClass
                         Dim VD = From A1 In Hauptfenster.XDocDB.<Datenbank>.<Eintrag>
                             Where A1.<ID>.Value = "FA"
                             Select A1.<Titel>.Value
-
-                        VD.ToList()
 
                         Hauptfenster.cbWBinhAnz.Items.Clear()
                         For Each Var In VD
@@ -509,8 +505,6 @@ Public Class TreeviewClass
                         Dim VD = From R In Hauptfenster.XDocDB.<Datenbank>.<Eintrag>
                             Where R.<ID>.Value = "FA"
                             Select R.<Titel>.Value
-
-                        VD.ToList()
 
                         Hauptfenster.cbTRinhAnz.Items.Clear()
                         For Each Var In VD
@@ -904,14 +898,14 @@ Public Class TreeviewClass
                         ' below also set the heading, description, images and buttons. Any other
                         ' value, or a missing one, leaves those from the previous SFA entry in
                         ' place.
-                        Dim xyz = Z...<Standard>.Value
-                        Hauptfenster.lbSFALsgwaeAnz.Text = xyz
+                        Dim Standard = Z...<Standard>.Value
+                        Hauptfenster.lbSFALsgwaeAnz.Text = Standard
                         ' Paired standards share one heading. The cmdSFA4 buttons are set by
                         ' group: 1.2.x enables only cmdSFA4RechtsAnz, 2.1.2 enables both, and
                         ' 4.1.x enables only cmdSFA4LinksAnz. cmdSFALinksAnz and cmdSFARechtsAnz
                         ' are set within a pair: the first standard enables only Rechts, the
                         ' second only Links. 2.1.2 has no partner and enables neither.
-                        If xyz = "Standard 1.2.1" Then
+                        If Standard = "Standard 1.2.1" Then
                             Hauptfenster.lbSFAGewNameAnz.Text = "Standard 1.2.1 und Standard 1.2.2"
                             Hauptfenster.rtbSFABeschrAnz.Text = "Standard 1.2.1: Wenn im Kontakt zweier Stoffe neben der nützlichen Wirkung eine negative Erscheinung auftritt, das hinzufügen fremder Stoffe erlaubt ist und die Stoffe keinen direkten Kontakt benötigen, dann soll ein dritter, nach Möglichkeit leicht verfügbarer und billiger Stoff S3 zwischen die Stoffe S1 und S2 eingeführt werden."
                             Hauptfenster.pbSFASFM1Anz.Image = My.Resources.A1
@@ -920,7 +914,7 @@ Public Class TreeviewClass
                             Hauptfenster.cmdSFA4RechtsAnz.Enabled = True
                             Hauptfenster.cmdSFALinksAnz.Enabled = False
                             Hauptfenster.cmdSFARechtsAnz.Enabled = True
-                        ElseIf xyz = "Standard 1.2.2" Then
+                        ElseIf Standard = "Standard 1.2.2" Then
                             Hauptfenster.lbSFAGewNameAnz.Text = "Standard 1.2.1 und Standard 1.2.2"
                             Hauptfenster.rtbSFABeschrAnz.Text = "Standard 1.2.2: Wenn im Kontakt zweier Stoffe neben der nützlichen Wirkung eine negative Erscheinung auftritt, die Stoffe keinen direkten Kontakt benötigen aber das hinzufügen fremder Stoffe unerwünscht ist, dann soll ein dritter Stoff S‘1,2 zwischen die Stoffe S1 und S2 eingeführt werden, der eine Modifikation eines oder beider vorhandenen Stoffe darstellt."
                             Hauptfenster.pbSFALsgAnz.Image = My.Resources.Lsg2
@@ -929,7 +923,7 @@ Public Class TreeviewClass
                             Hauptfenster.cmdSFA4RechtsAnz.Enabled = True
                             Hauptfenster.cmdSFALinksAnz.Enabled = True
                             Hauptfenster.cmdSFARechtsAnz.Enabled = False
-                        ElseIf xyz = "Standard 2.1.2" Then
+                        ElseIf Standard = "Standard 2.1.2" Then
                             Hauptfenster.lbSFAGewNameAnz.Text = "Standard 2.1.2"
                             Hauptfenster.rtbSFABeschrAnz.Text = "Standard 2.1.2: Wenn die Effektivität und Steuerbarkeit eines vollständigen Stoff-Feld-Modells erhöht werden soll und die vorhandenen Stoffe nicht ersetzt oder geändert werden dürfen, dann ist das Stoff-Feld-Modell zu verdoppeln. Ein zweites, leicht steuerbares Feld F2 wird eingeführt."
                             Hauptfenster.pbSFALsgAnz.Image = My.Resources.Lsg3
@@ -938,7 +932,7 @@ Public Class TreeviewClass
                             Hauptfenster.cmdSFA4RechtsAnz.Enabled = True
                             Hauptfenster.cmdSFALinksAnz.Enabled = False
                             Hauptfenster.cmdSFARechtsAnz.Enabled = False
-                        ElseIf xyz = "Standard 4.1.1" Then
+                        ElseIf Standard = "Standard 4.1.1" Then
                             Hauptfenster.lbSFAGewNameAnz.Text = "Standard 4.1.1 und Standard 4.1.2"
                             Hauptfenster.rtbSFABeschrAnz.Text = "Standard 4.1.1: Wenn eine Messung oder Erkennung in einem technischen System auszuführen ist, muss zunächst geprüft werden, ob das Problem nicht derart geändert werden kann, dass eine Messung oder Erkennung nicht mehr notwendig ist."
                             Hauptfenster.pbSFALsgAnz.Image = My.Resources.Lsg4
@@ -947,7 +941,7 @@ Public Class TreeviewClass
                             Hauptfenster.cmdSFA4RechtsAnz.Enabled = False
                             Hauptfenster.cmdSFALinksAnz.Enabled = False
                             Hauptfenster.cmdSFARechtsAnz.Enabled = True
-                        ElseIf xyz = "Standard 4.1.2" Then
+                        ElseIf Standard = "Standard 4.1.2" Then
                             Hauptfenster.lbSFAGewNameAnz.Text = "Standard 4.1.1 und Standard 4.1.2"
                             Hauptfenster.rtbSFABeschrAnz.Text = "Standard 4.1.2: Wenn ein Problem eine Messung oder Erkennung erfordert und es nicht möglich ist, das Problem derart zu ändern, dass keine Messung oder Erkennung notwendig ist, sollen die Eigenschaften einer Kopie des Objektes für die Messung oder Erkennung verarbeitet werden."
                             Hauptfenster.pbSFALsgAnz.Image = My.Resources.Lsg5
