@@ -13,8 +13,6 @@ Public Class IdeeTW
         ' are dropped before the entry is added.
         Hauptfenster.XDocDB = XDocument.Load(Hauptfenster.Pfad)
         Dim XElementDatenbank As XElement = (From Element In Hauptfenster.XDocDB.Descendants("Datenbank") Select Element).Single()
-        Dim XElementEinträge = New XElement("Eintrag") ' als Pfad
-        Dim XElementTitel As XElement
         Dim Titel As String
         ' Same title scheme as IdeePNFD; an empty description leaves a trailing space after the
         ' time.
@@ -22,21 +20,21 @@ Public Class IdeeTW
         '####################################################################################
         '                           Abfragen und Schreiben "Gewählt"
         '####################################################################################
-        Dim XElementEinträge2 = New XElement("Eintrag")
-        Dim XElementVater As XElement
-        Dim XElementTitel2 As XElement
-        Dim XElementTitel3 As XElement
-        Dim XElementVater2 As XElement
-        XElementTitel2 = New XElement("Titel", Titel)
-        XElementEinträge2.Add(XElementTitel2)
-        XElementTitel3 = New XElement("ID", "Idee")
-        XElementEinträge2.Add(XElementTitel3)
+        Dim XElementEinträge = New XElement("Eintrag")
+        Dim XElementGewaehlt As XElement
+        Dim XElementTitel As XElement
+        Dim XElementID As XElement
+        Dim XElementBeschreibung As XElement
+        XElementTitel = New XElement("Titel", Titel)
+        XElementEinträge.Add(XElementTitel)
+        XElementID = New XElement("ID", "Idee")
+        XElementEinträge.Add(XElementID)
         ' The list accepts only its forty items, so Gewaehlt holds the full item text, such as "14
         ' - Krümmung", or is empty when no principle was picked.
-        XElementVater = New XElement("Gewaehlt", cbTWIdeePrin.Text)
-        XElementEinträge2.Add(XElementVater)
-        XElementVater2 = New XElement("Beschreibung", rtbTWIdeeBeschr.Text)
-        XElementEinträge2.Add(XElementVater2)
+        XElementGewaehlt = New XElement("Gewaehlt", cbTWIdeePrin.Text)
+        XElementEinträge.Add(XElementGewaehlt)
+        XElementBeschreibung = New XElement("Beschreibung", rtbTWIdeeBeschr.Text)
+        XElementEinträge.Add(XElementBeschreibung)
         '####################################################################################
         '                           Ende Abfragen und Schreiben "Gewählt"
         '####################################################################################
@@ -44,20 +42,18 @@ Public Class IdeeTW
         '                           Abfragen und Schreiben "Woher" und "zu"
         '####################################################################################
         Dim XElementWoher As XElement
-        Dim XElementWoherText As XElement
         Dim XElementZu As XElement
-        Dim XElementZuText As XElement
         ' The TW panel is checked before PW; with neither visible, Woher and zu are left out.
         If Hauptfenster.pnlTWAnz.Visible = True Then
             XElementWoher = New XElement("Woher", Hauptfenster.tbTWNameAnz.Text)
-            XElementEinträge2.Add(XElementWoher)
+            XElementEinträge.Add(XElementWoher)
             XElementZu = New XElement("zu", Hauptfenster.lbTWZugAnz.Text)
-            XElementEinträge2.Add(XElementZu)
+            XElementEinträge.Add(XElementZu)
         ElseIf Hauptfenster.pnlPWAnz.Visible = True Then
-            XElementWoherText = New XElement("Woher", Hauptfenster.tbPWNameAnz.Text)
-            XElementEinträge2.Add(XElementWoherText)
-            XElementZuText = New XElement("zu", Hauptfenster.lbPWZugAnz.Text)
-            XElementEinträge2.Add(XElementZuText)
+            XElementWoher = New XElement("Woher", Hauptfenster.tbPWNameAnz.Text)
+            XElementEinträge.Add(XElementWoher)
+            XElementZu = New XElement("zu", Hauptfenster.lbPWZugAnz.Text)
+            XElementEinträge.Add(XElementZu)
         End If
         '####################################################################################
         '                           Ende Abfragen und Schreiben "Woher" und "zu"
@@ -74,7 +70,7 @@ Public Class IdeeTW
         '####################################################################################
         '                 Ende Einfügen inweitere TreeNodes des noch selektierten Nodes
         '####################################################################################
-        XElementDatenbank.Add(XElementEinträge2)
+        XElementDatenbank.Add(XElementEinträge)
         Hauptfenster.XDocDB.Save(Hauptfenster.Pfad)
         Me.Close()
     End Sub

@@ -22,7 +22,7 @@ Public Class PWClass
         Hauptfenster.XDocDB = XDocument.Load(Hauptfenster.Pfad)
         ' Single throws when the file has no Datenbank element or more than one.
         Dim rt = Hauptfenster.XDocDB.Descendants("Datenbank").Single
-        Dim ekt = New XElement("Eintrag")
+        Dim xElemEnt = New XElement("Eintrag")
 
         ' An entry is written only when the sub-method or the method differs from the one
         ' remembered at the last save. Otherwise the file is saved unchanged and no tree node is
@@ -32,28 +32,28 @@ Public Class PWClass
 
 
             Dim elm = New XElement("Titel", Hauptfenster.tbPWName.Text)
-            ekt.Add(elm)
+            xElemEnt.Add(elm)
 
             Dim elm1 = New XElement("ID", "PW")
-            ekt.Add(elm1)
+            xElemEnt.Add(elm1)
 
             Dim elm8 = New XElement("ZuAufg", Hauptfenster.tbPWBezeichnung.Text)
-            ekt.Add(elm8)
+            xElemEnt.Add(elm8)
 
             Dim elm2 = New XElement("Parameter", Hauptfenster.tbParameter.Text)
-            ekt.Add(elm2)
+            xElemEnt.Add(elm2)
 
             Dim elm9 = New XElement("Soll1", Hauptfenster.tbSOLL1.Text)
-            ekt.Add(elm9)
+            xElemEnt.Add(elm9)
 
             Dim elm10 = New XElement("Um1", Hauptfenster.tbUM1.Text)
-            ekt.Add(elm10)
+            xElemEnt.Add(elm10)
 
             Dim elm3 = New XElement("Soll2", Hauptfenster.tbSOLL2.Text)
-            ekt.Add(elm3)
+            xElemEnt.Add(elm3)
 
             Dim elm11 = New XElement("Um2", Hauptfenster.tbUM2.Text)
-            ekt.Add(elm11)
+            xElemEnt.Add(elm11)
 
             Dim Methode As String
             Dim Untermethode As String
@@ -71,56 +71,56 @@ Public Class PWClass
             End Select
 
             Dim elm4 = New XElement("Methode", Methode)
-            ekt.Add(elm4)
+            xElemEnt.Add(elm4)
 
             Dim elm14 = New XElement("Untermethode", Untermethode)
-            ekt.Add(elm14)
+            xElemEnt.Add(elm14)
 
             Dim elm5 = New XElement("Prin1", Hauptfenster.lbPrin1PW.Text)
-            ekt.Add(elm5)
+            xElemEnt.Add(elm5)
 
             Dim elm6 = New XElement("Prin2", Hauptfenster.lbPrin2PW.Text)
-            ekt.Add(elm6)
+            xElemEnt.Add(elm6)
 
             Dim elm7 = New XElement("Prin3", Hauptfenster.lbPrin3PW.Text)
-            ekt.Add(elm7)
+            xElemEnt.Add(elm7)
 
             Dim elm12 = New XElement("Prin4", Hauptfenster.lbPrin4PW.Text)
-            ekt.Add(elm12)
+            xElemEnt.Add(elm12)
 
             Dim elm13 = New XElement("Prin5", Hauptfenster.lbPrin5PW.Text)
-            ekt.Add(elm13)
+            xElemEnt.Add(elm13)
 
             Dim elm15 = New XElement("Prin6", Hauptfenster.lbPrin6PW.Text)
-            ekt.Add(elm15)
+            xElemEnt.Add(elm15)
 
-            rt.Add(ekt)
+            rt.Add(xElemEnt)
         Else
             If Hauptfenster.cbMethode.Text <> Hauptfenster.Methode Then
 
                 Dim elm = New XElement("Titel", Hauptfenster.tbPWName.Text)
-                ekt.Add(elm)
+                xElemEnt.Add(elm)
 
                 Dim elm1 = New XElement("ID", "PW")
-                ekt.Add(elm1)
+                xElemEnt.Add(elm1)
 
                 Dim elm15 = New XElement("ZuAufg", Hauptfenster.tbPWBezeichnung.Text)
-                ekt.Add(elm15)
+                xElemEnt.Add(elm15)
 
                 Dim elm2 = New XElement("Parameter", Hauptfenster.tbParameter.Text)
-                ekt.Add(elm2)
+                xElemEnt.Add(elm2)
 
                 Dim elm9 = New XElement("Soll1", Hauptfenster.tbSOLL1.Text)
-                ekt.Add(elm9)
+                xElemEnt.Add(elm9)
 
                 Dim elm12 = New XElement("Um1", Hauptfenster.tbUM1.Text)
-                ekt.Add(elm12)
+                xElemEnt.Add(elm12)
 
                 Dim elm3 = New XElement("Soll2", Hauptfenster.tbSOLL2.Text)
-                ekt.Add(elm3)
+                xElemEnt.Add(elm3)
 
                 Dim elm13 = New XElement("Um2", Hauptfenster.tbUM2.Text)
-                ekt.Add(elm13)
+                xElemEnt.Add(elm13)
 
                 Dim Methode As String
                 Dim Untermethode As String
@@ -136,30 +136,30 @@ Public Class PWClass
                 End Select
 
                 Dim elm4 = New XElement("Methode", Methode)
-                ekt.Add(elm4)
+                xElemEnt.Add(elm4)
 
                 Dim elm14 = New XElement("Untermethode", Untermethode)
-                ekt.Add(elm14)
+                xElemEnt.Add(elm14)
 
                 Dim elm5 = New XElement("Prin1", Hauptfenster.lbPrin1PW.Text)
-                ekt.Add(elm5)
+                xElemEnt.Add(elm5)
 
                 Dim elm6 = New XElement("Prin2", Hauptfenster.lbPrin2PW.Text)
-                ekt.Add(elm6)
+                xElemEnt.Add(elm6)
 
                 Dim elm7 = New XElement("Prin3", Hauptfenster.lbPrin3PW.Text)
-                ekt.Add(elm7)
+                xElemEnt.Add(elm7)
 
                 Dim elm8 = New XElement("Prin4", Hauptfenster.lbPrin4PW.Text)
-                ekt.Add(elm8)
+                xElemEnt.Add(elm8)
 
                 Dim elm10 = New XElement("Prin5", Hauptfenster.lbPrin5PW.Text)
-                ekt.Add(elm10)
+                xElemEnt.Add(elm10)
 
                 Dim elm11 = New XElement("Prin6", Hauptfenster.lbPrin6PW.Text)
-                ekt.Add(elm11)
+                xElemEnt.Add(elm11)
 
-                rt.Add(ekt)
+                rt.Add(xElemEnt)
             End If
         End If
 
@@ -167,9 +167,9 @@ Public Class PWClass
         ' node only for entries that were actually added. Nodes(0) requires a root node to exist
         ' already.
         If Hauptfenster.cbUntermethode.Text <> Hauptfenster.Untermethode Or Hauptfenster.cbMethode.Text <> Hauptfenster.Methode Then
-            Dim nodeLieferant As TreeNode
-            nodeLieferant = Hauptfenster.tvControll.Nodes(0).Nodes.Add(Hauptfenster.tbPWName.Text)
-            Hauptfenster.tvControll.SelectedNode = nodeLieferant
+            Dim neuerKnoten As TreeNode
+            neuerKnoten = Hauptfenster.tvControll.Nodes(0).Nodes.Add(Hauptfenster.tbPWName.Text)
+            Hauptfenster.tvControll.SelectedNode = neuerKnoten
         End If
 
 
@@ -231,24 +231,24 @@ Public Class PWClass
         ' Setting Value on an element collection in VB writes only the first element. So when
         ' several entries share the selected title, only the first one in document order is
         ' edited. When none match, nothing is written.
-        Dim gaa = From el In Hauptfenster.XDocDB.Descendants("Datenbank").Descendants("Eintrag") Where el.Descendants("Titel").Value = Hauptfenster.tvControll.SelectedNode.Text Select el
-        gaa.Elements("Parameter").Value = Hauptfenster.tbPWPara1Anz.Text
-        gaa.Elements("Soll1").Value = Hauptfenster.tbPWSoll1Anz.Text
-        gaa.Elements("Um1").Value = Hauptfenster.tbPWUm1Anz.Text
-        gaa.Elements("Soll2").Value = Hauptfenster.tbPWSoll2Anz.Text
-        gaa.Elements("Um2").Value = Hauptfenster.tbPWUm2Anz.Text
-        gaa.Elements("Methode").Value = Hauptfenster.tbPWMethAnz.Text
-        gaa.Elements("Untermethode").Value = Hauptfenster.tbPWUMethAnz.Text
-        gaa.Elements("Prin1").Value = Hauptfenster.lbPWPrin1Anz.Text
-        gaa.Elements("Prin2").Value = Hauptfenster.lbPWPrin2Anz.Text
-        gaa.Elements("Prin3").Value = Hauptfenster.lbPWPrin3Anz.Text
-        gaa.Elements("Prin4").Value = Hauptfenster.lbPWPrin4Anz.Text
-        gaa.Elements("Prin5").Value = Hauptfenster.lbPWPrin5Anz.Text
-        gaa.Elements("Prin6").Value = Hauptfenster.lbPWPrin6Anz.Text
-        ' Titel is rewritten last because the query in gaa is lazy and runs again on every line
+        Dim xEntElemente = From el In Hauptfenster.XDocDB.Descendants("Datenbank").Descendants("Eintrag") Where el.Descendants("Titel").Value = Hauptfenster.tvControll.SelectedNode.Text Select el
+        xEntElemente.Elements("Parameter").Value = Hauptfenster.tbPWPara1Anz.Text
+        xEntElemente.Elements("Soll1").Value = Hauptfenster.tbPWSoll1Anz.Text
+        xEntElemente.Elements("Um1").Value = Hauptfenster.tbPWUm1Anz.Text
+        xEntElemente.Elements("Soll2").Value = Hauptfenster.tbPWSoll2Anz.Text
+        xEntElemente.Elements("Um2").Value = Hauptfenster.tbPWUm2Anz.Text
+        xEntElemente.Elements("Methode").Value = Hauptfenster.tbPWMethAnz.Text
+        xEntElemente.Elements("Untermethode").Value = Hauptfenster.tbPWUMethAnz.Text
+        xEntElemente.Elements("Prin1").Value = Hauptfenster.lbPWPrin1Anz.Text
+        xEntElemente.Elements("Prin2").Value = Hauptfenster.lbPWPrin2Anz.Text
+        xEntElemente.Elements("Prin3").Value = Hauptfenster.lbPWPrin3Anz.Text
+        xEntElemente.Elements("Prin4").Value = Hauptfenster.lbPWPrin4Anz.Text
+        xEntElemente.Elements("Prin5").Value = Hauptfenster.lbPWPrin5Anz.Text
+        xEntElemente.Elements("Prin6").Value = Hauptfenster.lbPWPrin6Anz.Text
+        ' Titel is rewritten last because the query in xEntElemente is lazy and runs again on every line
         ' above, matching on the old title. If the title changed earlier, the later lines would
         ' match no entry and silently update nothing.
-        gaa.Elements("Titel").Value = Hauptfenster.tbPWNameAnz.Text
+        xEntElemente.Elements("Titel").Value = Hauptfenster.tbPWNameAnz.Text
         ' The tree node is renamed only after the XML update, so it keeps matching the old Titel
         ' while the query above still runs.
         Hauptfenster.tvControll.SelectedNode.Text = Hauptfenster.tbPWNameAnz.Text
