@@ -168,7 +168,7 @@ Partial Public Class Hauptfenster
     End Sub
 
     Private Sub ReportErstellenToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReportErstellenToolStripMenuItem1.Click
-        reportfkt.rtbSchreib()
+        reportfkt.htmlSchreib()
     End Sub
 
     Private Sub ÜberToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ÜberToolStripMenuItem2.Click, ÜberToolStripMenuItem3.Click

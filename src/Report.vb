@@ -33,7 +33,7 @@ Public Class Report
             ' Mid is 1-based and the prefix is followed by one space, so start 6 skips "NFD: ",
             ' e.g. "NFD: Motor" becomes "Motor". The other blocks use prefix length + 2 in the
             ' same way.
-            Dim KnfdA = tvDB.Nodes(1).Nodes(0).Nodes.Add(Mid(kNFD9I, 6))
+            tvDB.Nodes(1).Nodes(0).Nodes.Add(Mid(kNFD9I, 6))
         Next
         '##################################################################################################################
 
@@ -43,7 +43,7 @@ Public Class Report
         Dim kFA = allekFA.ToList()
 
         For Each kFAI In kFA
-            Dim KnfdA = tvDB.Nodes(1).Nodes(1).Nodes.Add(Mid(kFAI, 5))
+            tvDB.Nodes(1).Nodes(1).Nodes.Add(Mid(kFAI, 5))
         Next
         '##################################################################################################################
 
@@ -53,7 +53,7 @@ Public Class Report
         Dim kIV = allekIV.ToList()
 
         For Each kIVI In kIV
-            Dim KnfdA = tvDB.Nodes(1).Nodes(2).Nodes.Add(Mid(kIVI, 5))
+            tvDB.Nodes(1).Nodes(2).Nodes.Add(Mid(kIVI, 5))
         Next
         '##################################################################################################################
         Dim allekWB = From T In Hauptfenster.XDocDB.Descendants("Datenbank").Descendants("Eintrag")
@@ -62,7 +62,7 @@ Public Class Report
         Dim kWB = allekWB.ToList()
 
         For Each kWBI In kWB
-            Dim KnfdA = tvDB.Nodes(1).Nodes(3).Nodes.Add(Mid(kWBI, 5))
+            tvDB.Nodes(1).Nodes(3).Nodes.Add(Mid(kWBI, 5))
         Next
         '##################################################################################################################
 
@@ -72,7 +72,7 @@ Public Class Report
         Dim kTR = allekTR.ToList()
 
         For Each kTRI In kTR
-            Dim KnfdA = tvDB.Nodes(1).Nodes(4).Nodes.Add(Mid(kTRI, 5))
+            tvDB.Nodes(1).Nodes(4).Nodes.Add(Mid(kTRI, 5))
         Next
         '##################################################################################################################
         Dim allekFT = From T In Hauptfenster.XDocDB.Descendants("Datenbank").Descendants("Eintrag")
@@ -81,7 +81,7 @@ Public Class Report
         Dim kFT = allekFT.ToList()
 
         For Each kFTI In kFT
-            Dim KnfdA = tvDB.Nodes(1).Nodes(5).Nodes.Add(Mid(kFTI, 5))
+            tvDB.Nodes(1).Nodes(5).Nodes.Add(Mid(kFTI, 5))
         Next
         '##################################################################################################################
         Dim allekPNFD = From T In Hauptfenster.XDocDB.Descendants("Datenbank").Descendants("Eintrag")
@@ -90,7 +90,7 @@ Public Class Report
         Dim kPNFD = allekPNFD.ToList()
 
         For Each kPNFDI In kPNFD
-            Dim KnfdA = tvDB.Nodes(2).Nodes(0).Nodes.Add(Mid(kPNFDI, 7))
+            tvDB.Nodes(2).Nodes(0).Nodes.Add(Mid(kPNFDI, 7))
         Next
         '##################################################################################################################
         Dim allekTW = From T In Hauptfenster.XDocDB.Descendants("Datenbank").Descendants("Eintrag")
@@ -99,7 +99,7 @@ Public Class Report
         Dim kTW = allekTW.ToList()
 
         For Each kTWI In kTW
-            Dim KnfdA = tvDB.Nodes(2).Nodes(1).Nodes.Add(Mid(kTWI, 5))
+            tvDB.Nodes(2).Nodes(1).Nodes.Add(Mid(kTWI, 5))
         Next
         '##################################################################################################################
         Dim allekPW = From T In Hauptfenster.XDocDB.Descendants("Datenbank").Descendants("Eintrag")
@@ -108,7 +108,7 @@ Public Class Report
         Dim kPW = allekPW.ToList()
 
         For Each kPWI In kPW
-            Dim KnfdA = tvDB.Nodes(2).Nodes(2).Nodes.Add(Mid(kPWI, 5))
+            tvDB.Nodes(2).Nodes(2).Nodes.Add(Mid(kPWI, 5))
         Next
         '##################################################################################################################
         Dim allekSFA = From T In Hauptfenster.XDocDB.Descendants("Datenbank").Descendants("Eintrag")
@@ -117,7 +117,7 @@ Public Class Report
         Dim kSFA = allekSFA.ToList()
 
         For Each kSFAI In kSFA
-            Dim KnfdA = tvDB.Nodes(2).Nodes(3).Nodes.Add(Mid(kSFAI, 6))
+            tvDB.Nodes(2).Nodes(3).Nodes.Add(Mid(kSFAI, 6))
         Next
         '##################################################################################################################
         Dim allekA = From T In Hauptfenster.XDocDB.Descendants("Datenbank").Descendants("Eintrag")

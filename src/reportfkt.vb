@@ -4,7 +4,7 @@ Public Class reportfkt
     ''' Asks for a target file and writes the whole project tree into it as one HTML page. Returns
     ''' Nothing in every case, whether the user cancels or the report is written.
     ''' </summary>
-    Public Shared Function rtbSchreib()
+    Public Shared Function htmlSchreib()
         Dim SaveFileDialog1 As New SaveFileDialog
         SaveFileDialog1.Filter = "HTML (*.html)|*.html"
         SaveFileDialog1.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.Desktop)
@@ -256,16 +256,14 @@ Public Class reportfkt
                         End If
                     Next
 
-                    Dim ZwischenEinString As WBReport
-                    Dim ZwischenEinBild As WBReport
                     Dim Umwandlungsstring As String = Uebereintrag.Descendants("VonFA").Value
                     Dim Umwandlungstab As String = Uebereintrag.Descendants("Titel").Value
-                    ZwischenEinBild = WBReport.combo(Umwandlungsstring, Umwandlungstab)
+                    WBReport.combo(Umwandlungsstring, Umwandlungstab)
 
                     ' paint receives the same WBz that the <img> tag below uses. WBz must not
                     ' change between the call and the tag. The first WB entry links WB0.jpg, the
                     ' next WB1.jpg.
-                    ZwischenEinString = WBReport.paint(Uebereintrag.Descendants("Titel").Value, Ordner, Dateiname, WBz)
+                    WBReport.paint(Uebereintrag.Descendants("Titel").Value, Ordner, Dateiname, WBz)
                     Write.Write("</table><br><br>" & vbCrLf)
                     Write.Write("<img src="".\images_" & Dateiname & "\WB" & WBz & ".jpg""><br>")
                     WBz += 1
@@ -476,14 +474,13 @@ Public Class reportfkt
                     Write.Write("Stoff 1 " & Uebereintrag.Descendants("S1").Value & "<br>" & vbCrLf)
                     Write.Write("Stoff 2 " & Uebereintrag.Descendants("S2").Value & "<br>" & vbCrLf)
                     Write.Write("Genutzer Standard " & Uebereintrag.Descendants("Standard").Value & "<br>" & vbCrLf)
-                    Dim ZwischenEinString As SFAReport
                     Dim Bildname As String = Uebereintrag.Descendants("Standard").Value
                     Dim Tabname As String = Uebereintrag.Descendants("Titel").Value
 
                     ' pic receives t, and both image tags below use that same t. For example, the
                     ' first SFA entry links SFA0.jpg and LsgSFA0.jpg, and t is only incremented
                     ' after both tags are written.
-                    ZwischenEinString = SFAReport.pic(Tabname, Bildname, Ordner, Dateiname, t)
+                    SFAReport.pic(Tabname, Bildname, Ordner, Dateiname, t)
                     Write.Write("Stoff-Feld-Modell des Problems: <br>" & "<img src="".\images_" & Dateiname & "\SFA" & t & ".jpg""><br>" & vbCrLf)
                     Write.Write("Stoff-Feld-Modell der Lösung: <br>" & "<img src="".\images_" & Dateiname & "\LsgSFA" & t & ".jpg""><br>" & vbCrLf)
                     t += 1
