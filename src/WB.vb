@@ -106,23 +106,23 @@ Public Class WB
         aZahl()
         Dim j As Integer
         Dim a As Integer
-        For Each my As DataGridViewRow In Global.WindowsApplication.My.MyProject.Forms.Hauptfenster.dgvWBMain.Rows
-            If my.Cells(1).Value = "B" Or my.Cells(1).Value = "b" Then
+        For Each row As DataGridViewRow In Hauptfenster.dgvWBMain.Rows
+            If row.Cells(1).Value = "B" Or row.Cells(1).Value = "b" Then
                 ' B scores two above the best numbered A, because feld(max, 2) equals max. With A1
                 ' to A3 present, B gets 5. The score is stored as text and converted back when 2
                 ' is added.
-                my.Cells(2).Value = feld(max, 2) + 2
+                row.Cells(2).Value = feld(max, 2) + 2
             Else
-                If my.Cells(1).Value = "Ad" Or my.Cells(1).Value = "ad" Or my.Cells(1).Value = "AD" Then
+                If row.Cells(1).Value = "Ad" Or row.Cells(1).Value = "ad" Or row.Cells(1).Value = "AD" Then
                     ' Ad ties with A1, the top numbered score.
-                    my.Cells(2).Value = feld(max, 2)
+                    row.Cells(2).Value = feld(max, 2)
                 Else
                     ' Any other A or a code is looked up in both case forms. A code with no match
                     ' in feld keeps whatever score its cell already had.
-                    If Mid(my.Cells(1).Value, 1, 1) = "A" Or Mid(my.Cells(1).Value, 1, 1) = "a" Then
+                    If Mid(row.Cells(1).Value, 1, 1) = "A" Or Mid(row.Cells(1).Value, 1, 1) = "a" Then
                         For a = 0 To max
-                            If my.Cells(1).Value = feld(a, 0) Or my.Cells(1).Value = feld(a, 1) Then
-                                my.Cells(2).Value = feld(a, 2)
+                            If row.Cells(1).Value = feld(a, 0) Or row.Cells(1).Value = feld(a, 1) Then
+                                row.Cells(2).Value = feld(a, 2)
                             End If
                         Next
                     End If
@@ -190,10 +190,9 @@ Public Class WB
         Dim FunkGraph As Graphics = Hauptfenster.plnGraph.CreateGraphics()
         ' Drawing through CreateGraphics is not kept by the panel. A repaint of plnGraph erases
         ' the chart until this method runs again.
-        Dim endx As Graphics = Hauptfenster.plnGraph.CreateGraphics()
-        endx.Clear(Color.White)
+        FunkGraph.Clear(Color.White)
         ' Ein Pen- und Font-Objekt erzeugen
-        Dim i As New Pen(Brushes.Black, 2)
+        Dim Stift As New Pen(Brushes.Black, 2)
         Dim Font1 As New Font("Arial", 8)
         Dim Font2 As New Font("Arial", 9, FontStyle.Bold)
         ' Textausrichtung
@@ -211,29 +210,29 @@ Public Class WB
 
         ' The origin is at (60, 250) with 20 pixels per rating unit, so a rating of 10 reaches x
         ' 260 and y 50.
-        FunkGraph.DrawLine(i, 60, 10, 60, 260)
-        FunkGraph.DrawLine(i, 50, 250, 300, 250)
+        FunkGraph.DrawLine(Stift, 60, 10, 60, 260)
+        FunkGraph.DrawLine(Stift, 50, 250, 300, 250)
 
         'Pfeile
-        FunkGraph.DrawLine(i, 62, 17, 62, 21)
-        FunkGraph.DrawLine(i, 61, 13, 61, 21)
-        FunkGraph.DrawLine(i, 58, 17, 58, 21)
-        FunkGraph.DrawLine(i, 59, 13, 59, 21)
-        FunkGraph.DrawLine(i, 293, 252, 288, 252)
-        FunkGraph.DrawLine(i, 297, 251, 288, 251)
-        FunkGraph.DrawLine(i, 293, 248, 288, 248)
-        FunkGraph.DrawLine(i, 297, 249, 288, 249)
+        FunkGraph.DrawLine(Stift, 62, 17, 62, 21)
+        FunkGraph.DrawLine(Stift, 61, 13, 61, 21)
+        FunkGraph.DrawLine(Stift, 58, 17, 58, 21)
+        FunkGraph.DrawLine(Stift, 59, 13, 59, 21)
+        FunkGraph.DrawLine(Stift, 293, 252, 288, 252)
+        FunkGraph.DrawLine(Stift, 297, 251, 288, 251)
+        FunkGraph.DrawLine(Stift, 293, 248, 288, 248)
+        FunkGraph.DrawLine(Stift, 297, 249, 288, 249)
         'Liniern oben
-        FunkGraph.DrawLine(i, 110, 250, 110, 255)
+        FunkGraph.DrawLine(Stift, 110, 250, 110, 255)
         ' The long lines at x 160 and y 150 mark rating 5 on each axis and split the chart into
         ' quadrants.
-        FunkGraph.DrawLine(i, 160, 50, 160, 255)
-        FunkGraph.DrawLine(i, 210, 250, 210, 255)
-        FunkGraph.DrawLine(i, 260, 250, 260, 255)
-        FunkGraph.DrawLine(i, 60, 200, 55, 200)
-        FunkGraph.DrawLine(i, 260, 150, 55, 150)
-        FunkGraph.DrawLine(i, 60, 100, 55, 100)
-        FunkGraph.DrawLine(i, 60, 50, 55, 50)
+        FunkGraph.DrawLine(Stift, 160, 50, 160, 255)
+        FunkGraph.DrawLine(Stift, 210, 250, 210, 255)
+        FunkGraph.DrawLine(Stift, 260, 250, 260, 255)
+        FunkGraph.DrawLine(Stift, 60, 200, 55, 200)
+        FunkGraph.DrawLine(Stift, 260, 150, 55, 150)
+        FunkGraph.DrawLine(Stift, 60, 100, 55, 100)
+        FunkGraph.DrawLine(Stift, 60, 50, 55, 50)
 
 
         'Normwert aufzeichnen
@@ -251,40 +250,40 @@ Public Class WB
         FunkGraph.DrawString("10", Font2, Brushes.Black, 40, 50, rechts)
         FunkGraph.DrawString("5", Font2, Brushes.Black, 40, 150, rechts)
 
-        'kleinste 
+        'größte
         Dim n As Integer = 0
-        ' Despite the names, this loop keeps the largest function total, and row n holds it. Each
+        ' This loop keeps the largest function total, and row n holds it. Each
         ' rating is a row's share of that total times 10, so totals 2, 4 and 8 rate 2.5, 5.0 and
         ' 10.0. If every total is 0, every rating is 0.0.
-        Dim Min As Double = Hauptfenster.dgvWBFunkNorm.Rows(0).Cells(1).Value
+        Dim Groesste As Double = Hauptfenster.dgvWBFunkNorm.Rows(0).Cells(1).Value
         For Each m As DataGridViewRow In Hauptfenster.dgvWBFunkNorm.Rows
-            If m.Cells(1).Value > Min Then
-                Min = m.Cells(1).Value
+            If m.Cells(1).Value > Groesste Then
+                Groesste = m.Cells(1).Value
                 n = m.Index
             End If
         Next
-        Dim kleinste As Integer = Hauptfenster.dgvWBFunkNorm.Rows(n).Cells(1).Value
+        Dim Hoechstwert As Integer = Hauptfenster.dgvWBFunkNorm.Rows(n).Cells(1).Value
         For Each x As DataGridViewRow In Hauptfenster.dgvWBFunkNorm.Rows
             If x.Cells(0).Value <> "" Then
                 ' Format returns one-decimal text, which is converted back to a number when
                 ' plotted.
-                x.Cells(2).Value = Format(If(kleinste = 0, 0, (x.Cells(1).Value / kleinste) * 10), "0.0")
+                x.Cells(2).Value = Format(If(Hoechstwert = 0, 0, (x.Cells(1).Value / Hoechstwert) * 10), "0.0")
             End If
         Next
 
         Dim n2 As Double = 0
-        Dim Min2 As Double = Hauptfenster.dgvWBKostenNorm.Rows(0).Cells(1).Value
+        Dim Groesste2 As Double = Hauptfenster.dgvWBKostenNorm.Rows(0).Cells(1).Value
         For Each y As DataGridViewRow In Hauptfenster.dgvWBKostenNorm.Rows
-            If y.Cells(1).Value > Min2 Then
-                Min2 = y.Cells(1).Value
+            If y.Cells(1).Value > Groesste2 Then
+                Groesste2 = y.Cells(1).Value
                 n2 = y.Index
             End If
         Next
         ' Same scaling for the cost sums: the largest becomes 10.0.
-        Dim kleinste2 As Double = Hauptfenster.dgvWBKostenNorm.Rows(n2).Cells(1).Value
+        Dim Hoechstwert2 As Double = Hauptfenster.dgvWBKostenNorm.Rows(n2).Cells(1).Value
         For Each z As DataGridViewRow In Hauptfenster.dgvWBKostenNorm.Rows
             If z.Cells(0).Value <> "" Then
-                z.Cells(2).Value = Format(If(kleinste2 = 0, 0, (z.Cells(1).Value / kleinste2) * 10), "0.0")
+                z.Cells(2).Value = Format(If(Hoechstwert2 = 0, 0, (z.Cells(1).Value / Hoechstwert2) * 10), "0.0")
             End If
         Next
         Dim k As Integer = 0
@@ -309,7 +308,7 @@ Public Class WB
 
             End If
         Next
-        For Each Objekt As IDisposable In {FunkGraph, endx, i, Font1, Font2, rechts, links}
+        For Each Objekt As IDisposable In {FunkGraph, Stift, Font1, Font2, rechts, links}
             Objekt.Dispose()
         Next
 
@@ -372,10 +371,10 @@ Public Class WB
         ' then written to Pfad.
         MainDoc.Add(Eintrag)
         Hauptfenster.XDocDB.Save(Hauptfenster.Pfad)
-        Dim weiter As TreeNode
+        Dim neuerKnoten As TreeNode
         ' The new title goes under the first root node of the tree and becomes the selected node.
-        weiter = Hauptfenster.tvControll.Nodes(0).Nodes.Add(Hauptfenster.tbWBName.Text)
-        Hauptfenster.tvControll.SelectedNode = weiter
+        neuerKnoten = Hauptfenster.tvControll.Nodes(0).Nodes.Add(Hauptfenster.tbWBName.Text)
+        Hauptfenster.tvControll.SelectedNode = neuerKnoten
         Hauptfenster.cmdWBBack.Visible = True
         Hauptfenster.tbWBName.Text = Nothing
     End Function
@@ -477,17 +476,17 @@ Public Class WB
         aZahlAnz()
         Dim j As Integer
         Dim a As Integer
-        For Each my As DataGridViewRow In Global.WindowsApplication.My.MyProject.Forms.Hauptfenster.dgvWBMainAnz.Rows
-            If my.Cells(1).Value = "B" Or my.Cells(1).Value = "b" Then
-                my.Cells(2).Value = feld(max, 2) + 2
+        For Each row As DataGridViewRow In Hauptfenster.dgvWBMainAnz.Rows
+            If row.Cells(1).Value = "B" Or row.Cells(1).Value = "b" Then
+                row.Cells(2).Value = feld(max, 2) + 2
             Else
-                If my.Cells(1).Value = "Ad" Or my.Cells(1).Value = "ad" Or my.Cells(1).Value = "AD" Then
-                    my.Cells(2).Value = feld(max, 2)
+                If row.Cells(1).Value = "Ad" Or row.Cells(1).Value = "ad" Or row.Cells(1).Value = "AD" Then
+                    row.Cells(2).Value = feld(max, 2)
                 Else
-                    If Mid(my.Cells(1).Value, 1, 1) = "A" Or Mid(my.Cells(1).Value, 1, 1) = "a" Then
+                    If Mid(row.Cells(1).Value, 1, 1) = "A" Or Mid(row.Cells(1).Value, 1, 1) = "a" Then
                         For a = 0 To max
-                            If my.Cells(1).Value = feld(a, 0) Or my.Cells(1).Value = feld(a, 1) Then
-                                my.Cells(2).Value = feld(a, 2)
+                            If row.Cells(1).Value = feld(a, 0) Or row.Cells(1).Value = feld(a, 1) Then
+                                row.Cells(2).Value = feld(a, 2)
                             End If
                         Next
 
@@ -545,10 +544,9 @@ Public Class WB
         Next
         'Erstmal für ungerade
         Dim FunkGraph As Graphics = Hauptfenster.plnGraphAnz.CreateGraphics()
-        Dim endx As Graphics = Hauptfenster.plnGraphAnz.CreateGraphics()
-        endx.Clear(Color.White)
+        FunkGraph.Clear(Color.White)
         ' Ein Pen- und Font-Objekt erzeugen
-        Dim i As New Pen(Brushes.Black, 2)
+        Dim Stift As New Pen(Brushes.Black, 2)
         Dim Font1 As New Font("Arial", 8)
         Dim Font2 As New Font("Arial", 9, FontStyle.Bold)
         ' Textausrichtung
@@ -564,57 +562,57 @@ Public Class WB
         FunkGraph.DrawString("0", Font1, Brushes.Black, 55, 260, links)
         FunkGraph.DrawString("Kosten", Font2, Brushes.Black, 320, 260, rechts)
 
-        FunkGraph.DrawLine(i, 60, 10, 60, 260)
-        FunkGraph.DrawLine(i, 50, 250, 300, 250)
+        FunkGraph.DrawLine(Stift, 60, 10, 60, 260)
+        FunkGraph.DrawLine(Stift, 50, 250, 300, 250)
 
         'Pfeile
-        FunkGraph.DrawLine(i, 62, 17, 62, 21)
-        FunkGraph.DrawLine(i, 61, 13, 61, 21)
-        FunkGraph.DrawLine(i, 58, 17, 58, 21)
-        FunkGraph.DrawLine(i, 59, 13, 59, 21)
-        FunkGraph.DrawLine(i, 293, 252, 288, 252)
-        FunkGraph.DrawLine(i, 297, 251, 288, 251)
-        FunkGraph.DrawLine(i, 293, 248, 288, 248)
-        FunkGraph.DrawLine(i, 297, 249, 288, 249)
+        FunkGraph.DrawLine(Stift, 62, 17, 62, 21)
+        FunkGraph.DrawLine(Stift, 61, 13, 61, 21)
+        FunkGraph.DrawLine(Stift, 58, 17, 58, 21)
+        FunkGraph.DrawLine(Stift, 59, 13, 59, 21)
+        FunkGraph.DrawLine(Stift, 293, 252, 288, 252)
+        FunkGraph.DrawLine(Stift, 297, 251, 288, 251)
+        FunkGraph.DrawLine(Stift, 293, 248, 288, 248)
+        FunkGraph.DrawLine(Stift, 297, 249, 288, 249)
         'Liniern oben
-        FunkGraph.DrawLine(i, 110, 250, 110, 255)
-        FunkGraph.DrawLine(i, 160, 50, 160, 255)
-        FunkGraph.DrawLine(i, 210, 250, 210, 255)
-        FunkGraph.DrawLine(i, 260, 250, 260, 255)
-        FunkGraph.DrawLine(i, 60, 200, 55, 200)
-        FunkGraph.DrawLine(i, 260, 150, 55, 150)
-        FunkGraph.DrawLine(i, 60, 100, 55, 100)
-        FunkGraph.DrawLine(i, 60, 50, 55, 50)
+        FunkGraph.DrawLine(Stift, 110, 250, 110, 255)
+        FunkGraph.DrawLine(Stift, 160, 50, 160, 255)
+        FunkGraph.DrawLine(Stift, 210, 250, 210, 255)
+        FunkGraph.DrawLine(Stift, 260, 250, 260, 255)
+        FunkGraph.DrawLine(Stift, 60, 200, 55, 200)
+        FunkGraph.DrawLine(Stift, 260, 150, 55, 150)
+        FunkGraph.DrawLine(Stift, 60, 100, 55, 100)
+        FunkGraph.DrawLine(Stift, 60, 50, 55, 50)
 
 
-        'kleinste 
+        'größte
         Dim n As Integer = 0
-        Dim Min As Double = Hauptfenster.dgvWBFunkNormAnz.Rows(0).Cells(1).Value
+        Dim Groesste As Double = Hauptfenster.dgvWBFunkNormAnz.Rows(0).Cells(1).Value
         For Each m As DataGridViewRow In Hauptfenster.dgvWBFunkNormAnz.Rows
-            If m.Cells(1).Value > Min Then
-                Min = m.Cells(1).Value
+            If m.Cells(1).Value > Groesste Then
+                Groesste = m.Cells(1).Value
                 n = m.Index
             End If
         Next
-        Dim kleinste As Integer = Hauptfenster.dgvWBFunkNormAnz.Rows(n).Cells(1).Value
+        Dim Hoechstwert As Integer = Hauptfenster.dgvWBFunkNormAnz.Rows(n).Cells(1).Value
         For Each x As DataGridViewRow In Hauptfenster.dgvWBFunkNormAnz.Rows
             If x.Cells(0).Value <> "" Then
-                x.Cells(2).Value = Format(If(kleinste = 0, 0, (x.Cells(1).Value / kleinste) * 10), "0.0")
+                x.Cells(2).Value = Format(If(Hoechstwert = 0, 0, (x.Cells(1).Value / Hoechstwert) * 10), "0.0")
             End If
         Next
 
         Dim n2 As Double = 0
-        Dim Min2 As Double = Hauptfenster.dgvWBKostenNormAnz.Rows(0).Cells(1).Value
+        Dim Groesste2 As Double = Hauptfenster.dgvWBKostenNormAnz.Rows(0).Cells(1).Value
         For Each y As DataGridViewRow In Hauptfenster.dgvWBKostenNormAnz.Rows
-            If y.Cells(1).Value > Min2 Then
-                Min2 = y.Cells(1).Value
+            If y.Cells(1).Value > Groesste2 Then
+                Groesste2 = y.Cells(1).Value
                 n2 = y.Index
             End If
         Next
-        Dim kleinste2 As Double = Hauptfenster.dgvWBKostenNormAnz.Rows(n2).Cells(1).Value
+        Dim Hoechstwert2 As Double = Hauptfenster.dgvWBKostenNormAnz.Rows(n2).Cells(1).Value
         For Each z As DataGridViewRow In Hauptfenster.dgvWBKostenNormAnz.Rows
             If z.Cells(0).Value <> "" Then
-                z.Cells(2).Value = Format(If(kleinste2 = 0, 0, (z.Cells(1).Value / kleinste2) * 10), "0.0")
+                z.Cells(2).Value = Format(If(Hoechstwert2 = 0, 0, (z.Cells(1).Value / Hoechstwert2) * 10), "0.0")
             End If
         Next
         'Normwert aufzeichnen
@@ -655,7 +653,7 @@ Public Class WB
 
             End If
         Next
-        For Each Objekt As IDisposable In {FunkGraph, endx, i, Font1, Font2, rechts, links}
+        For Each Objekt As IDisposable In {FunkGraph, Stift, Font1, Font2, rechts, links}
             Objekt.Dispose()
         Next
 
