@@ -18,17 +18,17 @@ Public Class WBReport
         WBReport.wbrep1.Rows.Clear() ' clear Datagridview 1
         WBReport.wbrep2.Rows.Clear() ' clear Datagridview 2
         Dim counter As Integer = 0 ' counter = 0 for the Rowcount for Datagridview 1
-        Dim as1 = From b In Hauptfenster.XDocDB.Descendants("Datenbank").Descendants("Eintrag") _
+        Dim faEintrag = From b In Hauptfenster.XDocDB.Descendants("Datenbank").Descendants("Eintrag") _
         Where b.Descendants("Titel").Value = FA Select b ' search in the XML for the fitting FA's
-        Dim as2 = From b In Hauptfenster.XDocDB.Descendants("Datenbank").Descendants("Eintrag") _
+        Dim wbEintrag = From b In Hauptfenster.XDocDB.Descendants("Datenbank").Descendants("Eintrag") _
         Where b.Descendants("Titel").Value = WB Select b
         ' search in the XML for the fitting WB's
         ' titel in FA in Funktion ?
         Dim testList As New List(Of String) ' List for All Functions in the WB
-        For Each kompNode In as1.Descendants("Komp") ' search all Function comps in the FA
+        For Each kompNode In faEintrag.Descendants("Komp") ' search all Function comps in the FA
             testList.Add(kompNode.Value)
         Next kompNode
-        For Each items In as1.Descendants("Item") ' search all Item comps in the WB
+        For Each items In faEintrag.Descendants("Item") ' search all Item comps in the WB
             ' Each Item needs at least three parts split by "!=!", or result(2) is out of range.
             Dim result() As String = Split(items.Value, "!=!") ' split the string in all Names
             If testList.Contains(result(0)) Then ' is the Name in the Function list
@@ -41,7 +41,7 @@ Public Class WBReport
                 counter = counter + 1 ' increase the counter +1
             End If
         Next
-        For Each Values In as2.Descendants("Main") ' search all Main comps in the WB
+        For Each Values In wbEintrag.Descendants("Main") ' search all Main comps in the WB
             Dim result() As String = Split(Values.Value, "!=!") ' split the string in all Names
             ' Name of the function, A or B function
             For Each row As DataGridViewRow In WBReport.wbrep1.Rows ' search all Rows in the Function List Datagridview
@@ -50,12 +50,12 @@ Public Class WBReport
                 End If
             Next
         Next
-        Dim alarliste As New List(Of String) ' all FA Functions
+        Dim Komponenten As New List(Of String) ' all FA Functions
         For Each row As DataGridViewRow In WBReport.wbrep1.Rows ' search all Rows in the Function List Datagridview
             Dim result() As String = Split(row.Cells(0).Value, " ")
             If result(0) <> "" Then
-                If alarliste.Contains(result(0)) = False Then ' write in liste
-                    alarliste.Add(result(0))
+                If Komponenten.Contains(result(0)) = False Then ' write in liste
+                    Komponenten.Add(result(0))
                 End If
             End If
         Next
@@ -67,7 +67,7 @@ Public Class WBReport
             WBReport.wbrep2.Rows(counter).Cells(0).Value = liste ' new Value in datagridview
             counter = counter + 1
         Next
-        For Each Costs In as2.Descendants("Cost")
+        For Each Costs In wbEintrag.Descendants("Cost")
             ' A Cost entry needs four parts: the name and three cost values.
             Dim result() As String = Split(Costs.Value, "!=!")
             For Each row As DataGridViewRow In WBReport.wbrep2.Rows
@@ -83,8 +83,8 @@ Public Class WBReport
         For Each row As DataGridViewRow In WBReport.wbrep1.Rows
             Dim result() As String = Split(row.Cells(0).Value, " ")
             If result(0) <> "" Then
-                If alarliste.Contains(result(0)) = False Then
-                    alarliste.Add(result(0))
+                If Komponenten.Contains(result(0)) = False Then
+                    Komponenten.Add(result(0))
                 End If
             End If
         Next
@@ -171,10 +171,9 @@ Public Class WBReport
             End If
         Next
         Dim Vorlage As Graphics = WBReport.wbrepPB.CreateGraphics
-        Dim wbrepPB As New Bitmap(WBReport.wbrepPB.Width, WBReport.wbrepPB.Height, Vorlage)
-        Dim G As Graphics = Graphics.FromImage(wbrepPB) ' Set a new Graphics for the Picture Box 1
-        Dim g1 As Graphics = Graphics.FromImage(wbrepPB)
-        g1.Clear(Color.White)
+        Dim Bild As New Bitmap(WBReport.wbrepPB.Width, WBReport.wbrepPB.Height, Vorlage)
+        Dim G As Graphics = Graphics.FromImage(Bild) ' Set a new Graphics for the Picture Box 1
+        G.Clear(Color.White)
         Dim Pen1 As New Pen(Brushes.Black, 2) ' Farbe und Breite Pen
         Dim fntb As Font = New Font("Arial", 8)
         Dim fntbold As Font = New Font("Arial", 9, FontStyle.Bold)
@@ -228,62 +227,62 @@ Public Class WBReport
         G.DrawString("10", fntbold, Brushes.Black, 40, 50, strFormat)
         G.DrawString("5", fntbold, Brushes.Black, 40, 150, strFormat)
 
-        Dim marks As Integer = 0
-        Dim maras As Double = WBReport.wbrep3.Rows(0).Cells(1).Value()
+        Dim n As Integer = 0
+        Dim Groesste As Double = WBReport.wbrep3.Rows(0).Cells(1).Value()
         For Each row As DataGridViewRow In WBReport.wbrep3.Rows
-            If row.Cells(1).Value() > maras Then
-                maras = row.Cells(1).Value()
-                marks = row.Index
+            If row.Cells(1).Value() > Groesste Then
+                Groesste = row.Cells(1).Value()
+                n = row.Index
             End If
         Next
-        Dim ms As Integer = (WBReport.wbrep3.Rows(marks).Cells(1).Value())
+        Dim Hoechstwert As Integer = (WBReport.wbrep3.Rows(n).Cells(1).Value())
         For Each row As DataGridViewRow In WBReport.wbrep3.Rows
             If row.Cells(0).Value <> "" Then
                 ' The largest level sum becomes 10.0 and the rest a share of it; sums 6 and 3 give
                 ' 10.0 and 5.0.
-                row.Cells(2).Value = Format(If(ms = 0, 0, (row.Cells(1).Value() / ms) * 10), "0.0")
+                row.Cells(2).Value = Format(If(Hoechstwert = 0, 0, (row.Cells(1).Value() / Hoechstwert) * 10), "0.0")
             End If
 
         Next
 
-        Dim markation As Double = 0
-        Dim majos As Double = WBReport.wbrep4.Rows(0).Cells(1).Value()
+        Dim n2 As Double = 0
+        Dim Groesste2 As Double = WBReport.wbrep4.Rows(0).Cells(1).Value()
         For Each row As DataGridViewRow In WBReport.wbrep4.Rows
-            If row.Cells(1).Value() > majos Then
-                majos = row.Cells(1).Value()
-                markation = row.Index
+            If row.Cells(1).Value() > Groesste2 Then
+                Groesste2 = row.Cells(1).Value()
+                n2 = row.Index
             End If
         Next
-        Dim ma As Double = (WBReport.wbrep4.Rows(markation).Cells(1).Value())
+        Dim Hoechstwert2 As Double = (WBReport.wbrep4.Rows(n2).Cells(1).Value())
         For Each row As DataGridViewRow In WBReport.wbrep4.Rows
             If row.Cells(0).Value <> "" Then
                 ' Same scaling for cost: the dearest function gets 10.0.
-                row.Cells(2).Value = Format(If(ma = 0, 0, (row.Cells(1).Value() / ma) * 10), "0.0")
+                row.Cells(2).Value = Format(If(Hoechstwert2 = 0, 0, (row.Cells(1).Value() / Hoechstwert2) * 10), "0.0")
             End If
         Next
-        Dim marko As Integer = 0
+        Dim k As Integer = 0
         For Each row As DataGridViewRow In WBReport.wbrep3.Rows
             If row.Cells(0).Value <> Nothing Then
-                ' AX is the vertical pixel and AY the horizontal one, at 20 pixels per unit from
+                ' posy is the vertical pixel and posx the horizontal one, at 20 pixels per unit from
                 ' the origin (60, 250); importance 5.0 and cost 10.0 put the mark at (260, 150).
-                Dim AX As Double = 250 - (row.Cells(2).Value * 20) ' X Value for the Diagramm Costm
+                Dim posy As Double = 250 - (row.Cells(2).Value * 20) ' vertical: the importance
                 Dim F1 As String = "X" ' String = X
-                ' marko walks wbrep4 in step with wbrep3, which holds only because combo fills
+                ' k walks wbrep4 in step with wbrep3, which holds only because combo fills
                 ' both from testList in the same order.
-                Dim AY As Double = 60 + (WBReport.wbrep4.Rows(marko).Cells(2).Value * 20) ' Y Value for the Diagramm
-                G.DrawString(F1, fntbold, Brushes.Red, AY, AX, strFormat) ' Draw the String to the Point
+                Dim posx As Double = 60 + (WBReport.wbrep4.Rows(k).Cells(2).Value * 20) ' horizontal: the cost
+                G.DrawString(F1, fntbold, Brushes.Red, posx, posy, strFormat) ' Draw the String to the Point
                 F1 = row.Cells(0).Value ' Name of the Function
-                AX = AX + 10
+                posy = posy + 10
                 ' The text is centred, so it moves right by 4 pixels per character to start beside
                 ' the mark.
-                AY = AY + (F1.Length * 4)
-                G.DrawString(F1, fntbold, Brushes.Red, AY, AX, strFormat)
-                marko = marko + 1
+                posx = posx + (F1.Length * 4)
+                G.DrawString(F1, fntbold, Brushes.Red, posx, posy, strFormat)
+                k = k + 1
             End If
         Next
         ' The images_ folder under pfad must exist before saving.
-        wbrepPB.Save(System.IO.Path.Combine(pfad, "images_" & projektname, "WB" & wb & ".jpg"))
-        For Each Objekt As IDisposable In {G, g1, Vorlage, Pen1, fntb, fntbold, strFormat, strFormat1, wbrepPB}
+        Bild.Save(System.IO.Path.Combine(pfad, "images_" & projektname, "WB" & wb & ".jpg"))
+        For Each Objekt As IDisposable In {G, Vorlage, Pen1, fntb, fntbold, strFormat, strFormat1, Bild}
             Objekt.Dispose()
         Next
     End Function
