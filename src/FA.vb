@@ -65,7 +65,7 @@ Public Class FA
             Dim UntenLinks As Integer = y
             x = y
             Hauptfenster.dgvFAInt.Rows(x).Cells(0).Style.BackColor = Color.Gray
-            While y > 0 ' 叱erfahren zum Zeichnen einer Linie in der obersten Zeile
+            While y > 0 ' Verfahren zum Zeichnen einer Linie in der obersten Zeile
                 Hauptfenster.dgvFAInt.Rows(x).Cells(y).Style.BackColor = Color.Gray
                 y -= 1
             End While
@@ -76,7 +76,7 @@ Public Class FA
             Dim i, j As Integer
             ' Only j = i is marked, which puts "-" at column i+1, the row's own component. For 3
             ' components the marked cells are (0,1), (1,2) and (2,3).
-            For i = 1 To ObenRechts ' 叱erfahren zum Zeichnen einer Diagonalen
+            For i = 1 To ObenRechts ' Verfahren zum Zeichnen einer Diagonalen
                 For j = 1 To UntenLinks
                     If j = i Then
                         Hauptfenster.dgvFAInt.Rows(i).Cells(j + 1).Style.BackColor = Color.LightGray
@@ -249,14 +249,14 @@ Public Class FA
             Dim UntenLinks As Integer = y
             x = y
             Hauptfenster.dgvFAIntAnz.Rows(x).Cells(0).Style.BackColor = Color.Gray
-            While y > 0 ' 叱erfahren zum Zeichnen einer Linie in der obersten Zeile
+            While y > 0 ' Verfahren zum Zeichnen einer Linie in der obersten Zeile
                 Hauptfenster.dgvFAIntAnz.Rows(x).Cells(y).Style.BackColor = Color.Gray
                 y -= 1
             End While
             Hauptfenster.dgvFAIntAnz.Rows(0).Cells(1).Style.BackColor = Color.LightGray
             Hauptfenster.dgvFAIntAnz.Rows(0).Cells(1).Value = "-"
             Dim i, j As Integer
-            For i = 1 To ObenRechts ' 叱erfahren zum Zeichnen einer Diagonalen
+            For i = 1 To ObenRechts ' Verfahren zum Zeichnen einer Diagonalen
                 For j = 1 To UntenLinks
                     If j = i Then
                         Hauptfenster.dgvFAIntAnz.Rows(i).Cells(j + 1).Style.BackColor = Color.LightGray

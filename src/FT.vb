@@ -21,13 +21,12 @@ Public Class FT
             Dim XELNEW10 As New XElement("Vorteil", .tbFTVor.Text) : XELNEW1.Add(XELNEW10)
             XELNEW6 = New XElement("Nachteil", .tbFTNach.Text) : XELNEW1.Add(XELNEW6)
             XELNEW5 = New XElement("KonSys", .tbFTKon.Text) : XELNEW1.Add(XELNEW5)
-            Dim XELNEW11 As XElement
             If .rbFTBas1.Checked = True Then
                 ' The leading "1 " or "2 " records which basis was chosen, ahead of the button
                 ' caption.
                 XELNEW7 = New XElement("Basis", "1 " + .rbFTBas1.Text) : XELNEW1.Add(XELNEW7)
             Else
-                XELNEW11 = New XElement("Basis", "2 " + .rbFTBas2.Text) : XELNEW1.Add(XELNEW11)
+                XELNEW7 = New XElement("Basis", "2 " + .rbFTBas2.Text) : XELNEW1.Add(XELNEW7)
             End If
             XELNEW8 = New XElement("Eig", .tbFTEig.Text) : XELNEW1.Add(XELNEW8)
 

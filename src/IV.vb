@@ -41,8 +41,8 @@ Public Class IV
         Dim TitelElement = New XElement("Titel", Hauptfenster.tbIVName.Text)
         nodeInhalt.Add(TitelElement)
 
-        Dim textElement = New XElement("ID", "IV")
-        nodeInhalt.Add(textElement)
+        Dim idElement = New XElement("ID", "IV")
+        nodeInhalt.Add(idElement)
 
         Dim VonFaElement = New XElement("VonFA", Hauptfenster.cbIVinh.Text)
         nodeInhalt.Add(VonFaElement)
@@ -87,8 +87,8 @@ Public Class IV
         Dim TitelElement = New XElement("Titel", Hauptfenster.tbIVNameAnz.Text)
         nodeInhalt.Add(TitelElement)
 
-        Dim textElement = New XElement("ID", "IV")
-        nodeInhalt.Add(textElement)
+        Dim idElement = New XElement("ID", "IV")
+        nodeInhalt.Add(idElement)
 
         Dim VonFaElement = New XElement("VonFA", Hauptfenster.cbIVinhAnz.Text)
         nodeInhalt.Add(VonFaElement)

@@ -54,10 +54,10 @@ Public Class NFD
         Hauptfenster.XDocDB.Save(Hauptfenster.Pfad)
 
         'Tree
-        Dim TotNodeNFD As TreeNode
-        TotNodeNFD = Hauptfenster.tvControll.Nodes(0).Nodes.Add(Hauptfenster.tbNFDName.Text)
+        Dim neuerKnoten As TreeNode
+        neuerKnoten = Hauptfenster.tvControll.Nodes(0).Nodes.Add(Hauptfenster.tbNFDName.Text)
 
-        Hauptfenster.tvControll.SelectedNode = TotNodeNFD
+        Hauptfenster.tvControll.SelectedNode = neuerKnoten
         Hauptfenster.cmdNFDBack.Visible = True
         Hauptfenster.tbNFDName.Text = Nothing
     End Function

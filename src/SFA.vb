@@ -30,12 +30,12 @@ Public Class SFA
         ' without a tree node.
         Hauptfenster.XDocDB.Save(Hauptfenster.Pfad)
 
-        Dim anzahltreeknoten As System.Windows.Forms.TreeNode
+        Dim neuerKnoten As System.Windows.Forms.TreeNode
         ' The title becomes the node text, which Change later uses to find the entry. Nodes(0)
         ' must exist.
-        anzahltreeknoten = Hauptfenster.tvControll.Nodes(0).Nodes.Add(Hauptfenster.tbSFAName.Text)
+        neuerKnoten = Hauptfenster.tvControll.Nodes(0).Nodes.Add(Hauptfenster.tbSFAName.Text)
 
-        Hauptfenster.tvControll.SelectedNode = anzahltreeknoten
+        Hauptfenster.tvControll.SelectedNode = neuerKnoten
         Hauptfenster.pnlSFA.Visible = False
         Hauptfenster.pnlSFAAnz.Visible = True
         Hauptfenster.pnlSFAAnz.Location = New System.Drawing.Point(259, 31)

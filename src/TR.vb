@@ -84,23 +84,23 @@ Public Class TR
 
     Public Shared Function Save()
         If TitelVergeben(Hauptfenster.tbTRName.Text) Then Exit Function
-        Dim xx As XElement = _
+        Dim Datenbank As XElement = _
             (From A In Hauptfenster.XDocDB.Descendants("Datenbank")).Single
-        Dim xxx As New XElement("Eintrag")
+        Dim Eintrag As New XElement("Eintrag")
         Dim Titel As New XElement("Titel", Hauptfenster.tbTRName.Text)
-        xxx.Add(Titel)
+        Eintrag.Add(Titel)
         Dim ID As New XElement("ID", "TR")
-        xxx.Add(ID)
+        Eintrag.Add(ID)
         Dim VonFA As New XElement("VonFA", Hauptfenster.cbTRinh.Text)
-        xxx.Add(VonFA)
+        Eintrag.Add(VonFA)
         For Each lvi As ListViewItem In Hauptfenster.lvTR.Items
             ' Stored as component, function, new component and rule joined by "!=!", for example
             ' "A!=!f!=!B!=!r"; a "!=!" inside any text shifts the fields on reading.
             Dim item As New XElement("Item", lvi.Text & "!=!" & lvi.SubItems(1).Text & "!=!" & _
                                      lvi.SubItems(2).Text & "!=!" & lvi.SubItems(3).Text)
-            xxx.Add(item)
+            Eintrag.Add(item)
         Next
-        xx.Add(xxx)
+        Datenbank.Add(Eintrag)
         ' The whole database is written to disk at once, so the entry persists even if the tree
         ' update below fails.
         Hauptfenster.XDocDB.Save(Hauptfenster.Pfad)
@@ -195,23 +195,23 @@ Public Class TR
         ' The node is renamed before the entry is rebuilt, so the tree already shows the new
         ' title.
         Hauptfenster.tvControll.SelectedNode.Text = Hauptfenster.tbTRNameAnz.Text
-        Dim xx As XElement = _
+        Dim Datenbank As XElement = _
             (From A In Hauptfenster.XDocDB.Descendants("Datenbank")).Single
         ' The rebuilt entry must keep the same layout as in Save, or the two kinds of entries
         ' differ.
-        Dim xxx As New XElement("Eintrag")
+        Dim Eintrag As New XElement("Eintrag")
         Dim Titel As New XElement("Titel", Hauptfenster.tbTRNameAnz.Text)
-        xxx.Add(Titel)
+        Eintrag.Add(Titel)
         Dim ID As New XElement("ID", "TR")
-        xxx.Add(ID)
+        Eintrag.Add(ID)
         Dim VonFA As New XElement("VonFA", Hauptfenster.cbTRinhAnz.Text)
-        xxx.Add(VonFA)
+        Eintrag.Add(VonFA)
         For Each lvi As ListViewItem In Hauptfenster.lvTRAnz.Items
             Dim item As New XElement("Item", lvi.Text & "!=!" & lvi.SubItems(1).Text & "!=!" & _
                                      lvi.SubItems(2).Text & "!=!" & lvi.SubItems(3).Text)
-            xxx.Add(item)
+            Eintrag.Add(item)
         Next
-        xx.Add(xxx)
+        Datenbank.Add(Eintrag)
         Hauptfenster.XDocDB.Save(Hauptfenster.Pfad)
     End Function
 

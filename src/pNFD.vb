@@ -57,10 +57,10 @@ Public Class pNFD
         ' panel.
         Hauptfenster.XDocDB.Save(Hauptfenster.Pfad)
         'Tree
-        Dim TotNodeNFD As TreeNode
-        TotNodeNFD = Hauptfenster.tvControll.Nodes(0).Nodes.Add(Hauptfenster.tbpNFDName.Text)
+        Dim neuerKnoten As TreeNode
+        neuerKnoten = Hauptfenster.tvControll.Nodes(0).Nodes.Add(Hauptfenster.tbpNFDName.Text)
 
-        Hauptfenster.tvControll.SelectedNode = TotNodeNFD
+        Hauptfenster.tvControll.SelectedNode = neuerKnoten
         Hauptfenster.pnlpNFD.Visible = False
         Hauptfenster.pnlpNFDAnz.Visible = True
         Hauptfenster.pnlpNFDAnz.Location = New Point(259, 31)
