@@ -14,9 +14,6 @@ Partial Public Class Hauptfenster
     Friend WithEvents dgvFAFunkAnz As System.Windows.Forms.DataGridView
     Friend WithEvents cmdFAWegAnz As System.Windows.Forms.Button
     Friend WithEvents lvFktmodAnz As System.Windows.Forms.ListView
-    ''' <summary>
-    ''' These three headers describe ListView columns as well, not grid columns.
-    ''' </summary>
     Friend WithEvents ColumnHeader1 As System.Windows.Forms.ColumnHeader
     Friend WithEvents ColumnHeader2 As System.Windows.Forms.ColumnHeader
     Friend WithEvents ColumnHeader3 As System.Windows.Forms.ColumnHeader
@@ -28,10 +25,6 @@ Partial Public Class Hauptfenster
     Friend WithEvents cmdEDBWahl As System.Windows.Forms.Button
     Friend WithEvents gbEDBLinks As System.Windows.Forms.GroupBox
     Friend WithEvents lbEDB4 As System.Windows.Forms.Label
-    ''' <summary>
-    ''' A LinkLabel does not open anything by itself. A click only raises LinkClicked, and the
-    ''' action depends entirely on whatever handler is attached to that event.
-    ''' </summary>
     Friend WithEvents llbEDB4 As System.Windows.Forms.LinkLabel
     Friend WithEvents lbEDB3 As System.Windows.Forms.Label
     Friend WithEvents llbEDB3 As System.Windows.Forms.LinkLabel
@@ -52,9 +45,6 @@ Partial Public Class Hauptfenster
     Friend WithEvents lbTEDBZugAnz As System.Windows.Forms.Label
     Friend WithEvents gbEDBLinksAnz As System.Windows.Forms.GroupBox
     Friend WithEvents lbEDB4Anz As System.Windows.Forms.Label
-    ''' <summary>
-    ''' Like the editable link labels above, these only raise LinkClicked when clicked.
-    ''' </summary>
     Friend WithEvents llbEDB4Anz As System.Windows.Forms.LinkLabel
     Friend WithEvents lbEDB3Anz As System.Windows.Forms.Label
     Friend WithEvents llbEDB3Anz As System.Windows.Forms.LinkLabel
@@ -67,32 +57,15 @@ Partial Public Class Hauptfenster
     Friend WithEvents tbEDBNameAnz As System.Windows.Forms.TextBox
     Friend WithEvents cmdEDBAnzChange As System.Windows.Forms.Button
     Friend WithEvents ReportErstellenToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    ''' <summary>
-    ''' Button1 has a generic name, so its purpose is only visible from the handler attached to its
-    ''' Click event.
-    ''' </summary>
     Friend WithEvents Button1 As System.Windows.Forms.Button
 
-    ''' <summary>
-    ''' These three documents have no initializer, so each is Nothing until other code assigns it.
-    ''' Reading Root, Descendants or Save on one that is still Nothing throws a
-    ''' NullReferenceException, so any code that can run before a project is loaded must check for
-    ''' Nothing first.
-    ''' </summary>
+    ' The classic and the 2003 contradiction matrix, and the open project; each is Nothing until loaded.
     Public XDoc As XDocument
-    ''' <summary>
-    ''' XDoc2003 is a separate XDocument from XDoc. Changing one never changes the other unless code
-    ''' copies elements across explicitly.
-    ''' </summary>
     Public XDoc2003 As XDocument
-    ''' <summary>
-    ''' XDocDB is a third, independent XDocument. Like the other two, it is Nothing until assigned.
-    ''' </summary>
     Public XDocDB As XDocument
     ''' <summary>
-    ''' Boolean fields start as False. Here only the display panels' Zurück handlers set a method's
-    ''' flag again; each keeps its last value for the lifetime of the form instance until other code
-    ''' changes it.
+    ''' In this file only the display panels' Zurück handlers set a method's flag again; each keeps
+    ''' its last value until other code changes it.
     ''' </summary>
     Public pNFDbool As Boolean
     Public TWbool As Boolean
@@ -102,34 +75,14 @@ Partial Public Class Hauptfenster
     Public NFDSuper As Boolean
     Public NFDSub As Boolean
     Public NFDSys As Boolean
-    ''' <summary>
-    ''' Integer fields start at 0. No range is enforced here, so any value that fits in an Integer
-    ''' can be stored.
-    ''' </summary>
     Public Funktion As Integer
     Public Kosten As Integer
-    ''' <summary>
-    ''' These two flags start as False, just like the other Boolean flags above.
-    ''' </summary>
     Public pNFDSuperJetzt As Boolean
     Public pNFDSubJetzt As Boolean
-    ''' <summary>
-    ''' VB identifiers are case-insensitive. These fields share a scope with controls such as tbDann
-    ''' and cbDANN, so a new member spelled "dann" or "ABER" would clash with the existing one
-    ''' rather than be a separate name.
-    ''' </summary>
     Public Dann As String
     Public Aber As String
-    ''' <summary>
-    ''' Methode and Untermethode start as Nothing. Compare them with String.IsNullOrEmpty, or with =
-    ''' "" in VB, which treats Nothing as equal to an empty string, rather than calling instance
-    ''' methods on them.
-    ''' </summary>
     Public Methode As String
     Public Untermethode As String
-    ''' <summary>
-    ''' aktuell starts as Nothing, like the other String fields.
-    ''' </summary>
     Public aktuell As String
 
     '--- Start ---
